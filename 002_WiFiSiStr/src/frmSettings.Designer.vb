@@ -1,0 +1,55 @@
+Partial Class frmSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl11 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents CheckEdit16 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents CheckEdit17 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents SimpleButton8 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton9 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SpinEdit1 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents CheckedListBoxControl1 As DevExpress.XtraEditors.CheckedListBoxControl
+    Friend WithEvents SimpleButton11 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents TextEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents SimpleButton7 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents PanelControl12 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SimpleButton10 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton12 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton14 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton13 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents PanelControl14 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents CheckEdit18 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SpinEdit2 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBarControl2 As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents ProgressBarControl3 As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBarControl4 As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents SimpleButton15 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CheckEdit19 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit20 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit21 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit22 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit23 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit24 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SimpleButton16 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton17 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ProgressBarControl5 As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+End Class
