@@ -17,6 +17,8 @@ Imports System.Runtime.InteropServices
 Partial Public Class frmSettings
     Inherits System.Windows.Forms.Form
 
+    Dim strSelPathLogs As String = GetSetting("WiFiSiStr", "Options", "strSelPathLogs", "") ' Last Selected Logs Path.
+    Dim ClicksOnAppend As Integer ' Clicks on the export box while no logs path is saved.
 
     Public Sub SelAll()
 

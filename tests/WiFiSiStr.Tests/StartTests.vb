@@ -1,0 +1,59 @@
+''' <summary>Job 1 (EULA), job 2 (single instance) and job 4 (dragging with magnets).</summary>
+Public Class StartTests
+
+    Public Sub New()
+        Store.Clear()
+        DefaultLang = "English"
+        IniLanguages()
+        SelLanguage()
+    End Sub
+
+    <Fact>
+    Public Sub EulaListsTheLanguagesAndAgreeRecordsAcceptance()
+        Using f As New Eula
+            f.Show()
+            Assert.Equal(17, f.ComboBoxEdit1.Properties.Items.Count)
+            f.ComboBoxEdit1.SelectedIndex = Array.IndexOf(LangListEng, "French") - 1
+            Assert.Equal("French", Store.Setting("DefaultLang"))
+            Assert.Equal(LangStrings(54), f.Button1.Text)
+            f.Button1.PerformClick()
+        End Using
+        Assert.True(UserAcceptEula)
+        Assert.Equal("True", Store.Setting("UserAcceptEula"))
+        Assert.Equal(Store.ProgramVersion(), Store.Setting("OldVersion"))
+    End Sub
+
+    <Fact>
+    Public Sub EulaDeclineRecordsNothing()
+        Using f As New Eula
+            f.Show()
+            f.Button2.PerformClick()
+        End Using
+        Assert.False(UserAcceptEula)
+        Assert.Equal("", Store.Setting("UserAcceptEula"))
+    End Sub
+
+    <Fact>
+    Public Sub GaugeSnapsToTheBordersAndSavesItsPlace()
+        Using f As frmMain = Store.NewGauge()
+            Assert.Equal(5, DockScale)
+            f.Left = 100 : f.Top = 100
+            f.DownWiFi(10, 10)
+            f.MoveWiFi(30, 20)
+            Assert.Equal(New Drawing.Point(120, 110), f.Location)
+            f.Left = 6
+            f.MoveWiFi(7, 10)
+            Assert.Equal(0, f.Left)
+            f.Left = 100
+            f.MoveWiFi(10, 10 - f.Top + 4)
+            Assert.Equal(0, f.Top)
+            Dim area As Drawing.Rectangle = Screen.PrimaryScreen.WorkingArea
+            f.Top = 100 : f.Left = area.Width - f.Width - 8
+            f.MoveWiFi(14, 10)
+            Assert.Equal(area.Width - f.Width, f.Left)
+            Assert.Equal(CStr(f.Left), Store.Setting("WiFiLeft"))
+            Assert.Equal(CStr(f.Top), Store.Setting("WiFiTop"))
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,35 @@
+''' <summary>Helpers for the tests: the settings store and the gauge as the program starts it.</summary>
+Module Store
+    ''' <summary>Removes every WiFi SiStr setting, so a test starts from an empty store.</summary>
+    Sub Clear()
+        For Each app As String In {"WiFiSiStr", "WiFiSiStr_User_Themes"}
+            Try
+                DeleteSetting(app)
+            Catch ex As ArgumentException
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>Records the EULA as accepted for this version, so frmMain starts without the dialog.</summary>
+    Sub AcceptEula()
+        EulaAgree(True)
+    End Sub
+
+    ''' <summary>The program's version as its own code reads Application.ProductVersion.</summary>
+    Function ProgramVersion() As String
+        Return Diagnostics.FileVersionInfo.GetVersionInfo(GetType(frmMain).Assembly.Location).ProductVersion
+    End Function
+
+    ''' <summary>A shown gauge, as My.Application starts it.</summary>
+    Function NewGauge() As frmMain
+        AcceptEula()
+        Dim f As New frmMain
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Function Setting(key As String) As String
+        Return GetSetting("WiFiSiStr", "Options", key, "")
+    End Function
+End Module
