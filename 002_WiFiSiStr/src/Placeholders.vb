@@ -12,9 +12,3 @@ Public Class frmBalloon
         Throw New NotImplementedException("frmBalloon: issue ""Tray, balloon, About, help and keyboard""")
     End Sub
 End Class
-
-Partial Public Class frmSettings
-    Sub ThemeDisplay()
-        Throw New NotImplementedException("ThemeDisplay: issue ""Settings window joined and themed""")
-    End Sub
-End Class

@@ -437,7 +437,7 @@ Partial Public Class frmSettings
         Process.Start(WFURL)
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
         ViewHistory()
     End Sub
 

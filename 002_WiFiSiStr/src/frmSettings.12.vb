@@ -406,26 +406,26 @@ Partial Public Class frmSettings
         AffStats()
     End Sub
 
-    Private Sub HyperLinkEdit2_OpenLink(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs)
+    Private Sub HyperLinkEdit2_OpenLink(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles HyperLinkEdit2.OpenLink
     End Sub
     ''' <summary>
     ''' Only one preview image is shown at a time, and leaving either link hides both.
     ''' </summary>
-    Private Sub HyperLinkEdit2_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HyperLinkEdit2_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles HyperLinkEdit2.MouseHover
         PictureEdit3.Visible = False
         PictureEdit2.Visible = True
     End Sub
-    Private Sub HyperLinkEdit2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HyperLinkEdit2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HyperLinkEdit2.MouseLeave
         PictureEdit3.Visible = False
         PictureEdit2.Visible = False
     End Sub
-    Private Sub HyperLinkEdit1_OpenLink(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs)
+    Private Sub HyperLinkEdit1_OpenLink(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles HyperLinkEdit1.OpenLink
     End Sub
-    Private Sub HyperLinkEdit1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HyperLinkEdit1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles HyperLinkEdit1.MouseHover
         PictureEdit2.Visible = False
         PictureEdit3.Visible = True
     End Sub
-    Private Sub HyperLinkEdit1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HyperLinkEdit1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HyperLinkEdit1.MouseLeave
         PictureEdit3.Visible = False
         PictureEdit2.Visible = False
     End Sub

@@ -139,7 +139,7 @@ Partial Public Class frmSettings
 #End Region
 
 #Region "Fenetre: Click Boutons"
-    Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
 
         ' Every button here first calls CheckSoundTime. If it leaves WrongSoundTime True, the
         ' click does nothing, so the window cannot close or check for updates with invalid alert
@@ -154,7 +154,7 @@ Partial Public Class frmSettings
         ChkUpdatesByUser = False
 
     End Sub
-    Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
 
         CheckSoundTime()
         If WrongSoundTime = True Then Exit Sub
@@ -166,7 +166,7 @@ Partial Public Class frmSettings
         Me.Dispose()
 
     End Sub
-    Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton2.Click
 
         CheckSoundTime()
         If WrongSoundTime = True Then Exit Sub
@@ -178,7 +178,7 @@ Partial Public Class frmSettings
 #End Region
 
 #Region "CheckEdit1: Afficher les infobulles?"
-    Private Sub CheckEdit1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckEdit1.CheckedChanged
         If CheckEdit1.Checked = True Then
             WShowTips = True
         ElseIf CheckEdit1.Checked = False Then
@@ -201,7 +201,7 @@ Partial Public Class frmSettings
     ''' The three boxes act as one radio group. If the user unchecks the last checked box,
     ''' CheckReset checks the box for the current DisplaySize again, so one size stays selected.
     ''' </summary>
-    Private Sub CheckEdit3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit3.CheckedChanged
         If CheckEdit3.Checked = False And CheckEdit4.Checked = False And CheckEdit5.Checked = False Then
             Call CheckReset()
         ElseIf CheckEdit3.Checked = True Then
@@ -209,7 +209,7 @@ Partial Public Class frmSettings
             CheckSelect()
         End If
     End Sub
-    Private Sub CheckEdit4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit4.CheckedChanged
         If CheckEdit3.Checked = False And CheckEdit4.Checked = False And CheckEdit5.Checked = False Then
             Call CheckReset()
         ElseIf CheckEdit4.Checked = True Then
@@ -217,7 +217,7 @@ Partial Public Class frmSettings
             CheckSelect()
         End If
     End Sub
-    Private Sub CheckEdit5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit5.CheckedChanged
         If CheckEdit3.Checked = False And CheckEdit4.Checked = False And CheckEdit5.Checked = False Then
             Call CheckReset()
         ElseIf CheckEdit5.Checked = True Then
@@ -264,7 +264,7 @@ Partial Public Class frmSettings
 #End Region
 
 #Region "Fenetre: Load Form"
-    Private Sub frmSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' MAJaffichage must run before the CheckReset calls, because it fills the texts and the
         ' style list that those values go into.
@@ -420,7 +420,7 @@ Partial Public Class frmSettings
 #End Region
 
 #Region "CheckEdit6_7-8_CheckChanged"
-    Private Sub CheckEdit6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit6.CheckedChanged
         If CheckEdit6.Checked = False And CheckEdit7.Checked = False And CheckEdit8.Checked = False Then
             Call CheckReset2()
         ElseIf CheckEdit6.Checked = True Then
@@ -428,7 +428,7 @@ Partial Public Class frmSettings
             CheckSelect2()
         End If
     End Sub
-    Private Sub CheckEdit7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit7.CheckedChanged
         If CheckEdit6.Checked = False And CheckEdit7.Checked = False And CheckEdit8.Checked = False Then
             Call CheckReset2()
         ElseIf CheckEdit7.Checked = True Then
@@ -436,7 +436,7 @@ Partial Public Class frmSettings
             CheckSelect2()
         End If
     End Sub
-    Private Sub CheckEdit8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit8.CheckedChanged
         If CheckEdit6.Checked = False And CheckEdit7.Checked = False And CheckEdit8.Checked = False Then
             Call CheckReset2()
         ElseIf CheckEdit8.Checked = True Then
@@ -478,7 +478,7 @@ Partial Public Class frmSettings
 #End Region
 
 #Region "CheckEdit9: Toujours visible?"
-    Private Sub CheckEdit9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit9.CheckedChanged
         If CheckEdit9.Checked = True Then
             AllOnTop = True
         ElseIf CheckEdit9.Checked = False Then
@@ -492,7 +492,7 @@ Partial Public Class frmSettings
     ''' <summary>
     ''' When unchecked, the Run value is written as an empty string rather than deleted.
     ''' </summary>
-    Private Sub CheckEdit10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit10.CheckedChanged
         If CheckEdit10.Checked = False Then
             fnSaveRegKey(enRegRoot.HKEY_CURRENT_USER, "Software\Microsoft\Windows\CurrentVersion\Run\", "WiFiSiStr", "")
             SaveSetting("WiFiSiStr", "Options", "WRunAtStart", CheckEdit10.Checked)
@@ -507,7 +507,7 @@ Partial Public Class frmSettings
 #End Region
 
 #Region "CheckEdit2: Valeur visible"
-    Private Sub CheckEdit2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckEdit2.CheckedChanged
         If CheckEdit2.Checked = True Then
             ValVisibl = True
         ElseIf CheckEdit2.Checked = False Then
@@ -523,7 +523,7 @@ Partial Public Class frmSettings
     ''' Same radio-group rule as the size boxes. The four boxes stand for DockScale values 0, 5, 10
     ''' and 15.
     ''' </summary>
-    Private Sub CheckEdit11_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit11_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckEdit11.CheckedChanged
         If CheckEdit11.Checked = False And CheckEdit12.Checked = False And CheckEdit13.Checked = False And CheckEdit14.Checked = False Then
             Call CheckReset3()
         ElseIf CheckEdit11.Checked = True Then
@@ -531,7 +531,7 @@ Partial Public Class frmSettings
             CheckSelect3()
         End If
     End Sub
-    Private Sub CheckEdit12_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit12_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckEdit12.CheckedChanged
         If CheckEdit11.Checked = False And CheckEdit12.Checked = False And CheckEdit13.Checked = False And CheckEdit14.Checked = False Then
             Call CheckReset3()
         ElseIf CheckEdit12.Checked = True Then
@@ -539,7 +539,7 @@ Partial Public Class frmSettings
             CheckSelect3()
         End If
     End Sub
-    Private Sub CheckEdit13_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit13_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckEdit13.CheckedChanged
         If CheckEdit11.Checked = False And CheckEdit12.Checked = False And CheckEdit13.Checked = False And CheckEdit14.Checked = False Then
             Call CheckReset3()
         ElseIf CheckEdit13.Checked = True Then
@@ -547,7 +547,7 @@ Partial Public Class frmSettings
             CheckSelect3()
         End If
     End Sub
-    Private Sub CheckEdit14_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit14_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckEdit14.CheckedChanged
         If CheckEdit11.Checked = False And CheckEdit12.Checked = False And CheckEdit13.Checked = False And CheckEdit14.Checked = False Then
             Call CheckReset3()
         ElseIf CheckEdit14.Checked = True Then
@@ -599,7 +599,7 @@ Partial Public Class frmSettings
 #End Region
 
 #Region "Langue selector"
-    Private Sub ComboBoxEdit1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxEdit1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxEdit1.SelectedIndexChanged
 
         ' Ignored during load, so filling the list does not start a language change.
         If AppStarting = True Then Exit Sub

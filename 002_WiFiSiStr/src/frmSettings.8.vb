@@ -13,7 +13,7 @@ Partial Public Class frmSettings
     Inherits System.Windows.Forms.Form
 
 
-    Private AppStarting As Boolean
+    Private AppStarting As Boolean = True
     Private AppClosing As Boolean
     Private ThemeChanging As Boolean
 
@@ -141,7 +141,7 @@ Partial Public Class frmSettings
         End If
     End Sub
 
-    Private Sub frmSettings_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmSettings_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Errors are ignored so every later teardown step still runs.
         On Error Resume Next
         AppClosing = True
@@ -158,7 +158,7 @@ Partial Public Class frmSettings
     ' ********************************************************************************************
     ' Pre-defined or 'user defined' theme combo
     ' ********************************************************************************************
-    Private Sub ComboBoxEdit2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxEdit2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxEdit2.SelectedIndexChanged
         ' Keeps the start-up selection from overwriting the saved theme.
         If AppStarting Then Exit Sub
 
@@ -176,6 +176,79 @@ Partial Public Class frmSettings
         ' ThemeChanging stays set only while the two calls above run.
         ThemeChanging = False
 
+    End Sub
+
+    ''' <summary>
+    ''' Paints the window in SelectedTheme's colours, the palette of frmMain.ThemeDisplay and
+    ''' AboutandBalloonColors: panel and gradient, label text, button text, bar back, start and end,
+    ''' then tooltip back, gradient, border, text and title. Theme "11" takes them from UserColor and
+    ''' its gradients from the Align_ settings; any other unknown value paints theme 0.
+    ''' </summary>
+    Public Sub ThemeDisplay()
+        Dim Pal() As Color
+        Select Case SelectedTheme
+            Case Is = "1"
+                Pal = New Color() {Color.DarkKhaki, Color.Black, Color.SaddleBrown, Color.Khaki, Color.Black, Color.Black, Color.Khaki, Color.DarkKhaki, Color.Black, Color.DimGray, Color.Khaki, Color.Black}
+            Case Is = "2"
+                Pal = New Color() {Color.Firebrick, Color.Black, Color.Khaki, Color.Khaki, Color.Black, Color.Black, Color.Firebrick, Color.Firebrick, Color.Black, Color.DimGray, Color.Khaki, Color.DarkKhaki}
+            Case Is = "3"
+                Pal = New Color() {Color.SpringGreen, Color.Fuchsia, Color.Crimson, Color.Black, Color.Fuchsia, Color.Fuchsia, Color.SpringGreen, Color.Fuchsia, Color.SpringGreen, Color.SlateGray, Color.Black, Color.Black}
+            Case Is = "4"
+                Pal = New Color() {Color.DodgerBlue, Color.Black, Color.Black, Color.Lavender, Color.Black, Color.Black, Color.DodgerBlue, Color.DodgerBlue, Color.Black, Color.SlateGray, Color.Lavender, Color.Black}
+            Case Is = "5"
+                Pal = New Color() {Color.SaddleBrown, Color.Black, Color.DarkKhaki, Color.Khaki, Color.SaddleBrown, Color.SaddleBrown, Color.Black, Color.SaddleBrown, Color.Black, Color.SaddleBrown, Color.Khaki, Color.DarkKhaki}
+            Case Is = "6"
+                Pal = New Color() {Color.SlateGray, Color.Black, Color.LightSteelBlue, Color.Lavender, Color.SlateGray, Color.SlateGray, Color.Black, Color.SlateGray, Color.Black, Color.SlateGray, Color.Lavender, Color.LightSteelBlue}
+            Case Is = "7"
+                Pal = New Color() {Color.SlateGray, Color.Black, Color.LightSteelBlue, Color.Lavender, Color.Black, Color.Black, Color.LightSteelBlue, Color.Black, Color.SlateGray, Color.SlateGray, Color.Lavender, Color.LightSteelBlue}
+            Case Is = "8"
+                Pal = New Color() {Color.DarkSlateGray, Color.Black, Color.Crimson, Color.Crimson, Color.Black, Color.Black, Color.SlateGray, Color.DarkSlateGray, Color.Black, Color.DarkSlateGray, Color.DarkOrange, Color.Crimson}
+            Case Is = "9"
+                Pal = New Color() {Color.LightCyan, Color.Black, Color.Black, Color.Lavender, Color.Black, Color.Black, Color.LightCyan, Color.SlateGray, Color.Black, Color.Black, Color.Lavender, Color.LightCyan}
+            Case Is = "10"
+                Pal = New Color() {Color.Red, Color.Black, Color.Black, Color.Lavender, Color.Black, Color.Black, Color.Red, Color.Red, Color.Black, Color.Black, Color.Lavender, Color.Black}
+            Case Is = "11"
+                Pal = New Color() {UserColor(1), UserColor(2), UserColor(3), UserColor(4), UserColor(6), UserColor(7), UserColor(8), UserColor(10), UserColor(11), UserColor(12), UserColor(14), UserColor(15)}
+            Case Else
+                Pal = New Color() {Color.MintCream, Color.SlateGray, Color.Black, Color.Black, Color.SlateGray, Color.SlateGray, Color.LightCyan, Color.SlateGray, Color.Black, Color.SlateGray, Color.Lavender, Color.LightCyan}
+        End Select
+
+        ThemeControls(Me.Controls, Pal, True)
+
+        For Each Tip As DevExpress.Utils.ToolTipController In New DevExpress.Utils.ToolTipController() {ToolTipController1, ToolTipController2}
+            Tip.Appearance.GradientMode = IIf(SelectedTheme = "11", Align_Tips, 1)
+            Tip.Appearance.BackColor = Pal(7)
+            Tip.Appearance.BackColor2 = Pal(8)
+            Tip.Appearance.BorderColor = Pal(9)
+            Tip.Appearance.ForeColor = Pal(10)
+            Tip.AppearanceTitle.ForeColor = Pal(11)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Colours the panels, buttons, labels, boxes and bars under Items; the window's own panels take
+    ''' Align_Main0 as their gradient in theme "11", the panels inside them Align_Sub1.
+    ''' </summary>
+    Private Sub ThemeControls(ByVal Items As Control.ControlCollection, ByVal Pal() As Color, ByVal Main As Boolean)
+        For Each Item As Control In Items
+            If TypeOf Item Is DevExpress.XtraEditors.PanelControl Then
+                CType(Item, DevExpress.XtraEditors.PanelControl).Appearance.GradientMode = IIf(SelectedTheme = "11", IIf(Main, Align_Main0, Align_Sub1), 1)
+                CType(Item, DevExpress.XtraEditors.PanelControl).Appearance.BackColor = Pal(0)
+                CType(Item, DevExpress.XtraEditors.PanelControl).Appearance.BackColor2 = Pal(1)
+            ElseIf TypeOf Item Is DevExpress.XtraEditors.SimpleButton Then
+                CType(Item, DevExpress.XtraEditors.SimpleButton).Appearance.GradientMode = IIf(SelectedTheme = "11", Align_Buttons, 1)
+                CType(Item, DevExpress.XtraEditors.SimpleButton).Appearance.BackColor = Pal(0)
+                CType(Item, DevExpress.XtraEditors.SimpleButton).Appearance.BackColor2 = Pal(1)
+                Item.ForeColor = Pal(3)
+            ElseIf TypeOf Item Is Label Or TypeOf Item Is DevExpress.XtraEditors.CheckEdit Then
+                Item.ForeColor = Pal(2)
+            ElseIf TypeOf Item Is DevExpress.XtraEditors.ProgressBarControl Then
+                CType(Item, DevExpress.XtraEditors.ProgressBarControl).Properties.Appearance.BackColor = Pal(4)
+                CType(Item, DevExpress.XtraEditors.ProgressBarControl).Properties.StartColor = Pal(5)
+                CType(Item, DevExpress.XtraEditors.ProgressBarControl).Properties.EndColor = Pal(6)
+            End If
+            ThemeControls(Item.Controls, Pal, False)
+        Next
     End Sub
 
     ''' <summary>

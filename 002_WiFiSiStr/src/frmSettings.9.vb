@@ -26,7 +26,7 @@ Partial Public Class frmSettings
     ''' Applies a newly picked style and saves it. If the active user theme carries its own style,
     ''' that theme is switched off so the picked style is not overridden.
     ''' </summary>
-    Private Sub ComboBoxEdit3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxEdit3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxEdit3.SelectedIndexChanged
 
         'Exit if the program is starting
         If AppStarting Then Exit Sub
@@ -82,7 +82,7 @@ Partial Public Class frmSettings
     End Sub
 
     'Time the Time
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         On Error Resume Next
         ' "T" is the long time pattern of the current culture.
         Label11.Text = Format(Now, "T")
@@ -358,7 +358,7 @@ Nxt2:
 
     End Sub
 
-    Private Sub frmSettings_Move(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmSettings_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Move
 
         'Exit if the program is starting
         If AppStarting Then Exit Sub
@@ -370,7 +370,7 @@ Nxt2:
         SaveSetting("WiFiSiStr", "Options", "WiFiTopSettings", Me.Top)
     End Sub
 
-    Private Sub CheckEdit15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckEdit15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit15.CheckedChanged
         If AppStarting Then Exit Sub
         AutoChckUpdates = CheckEdit15.Checked
         SaveSetting("WiFiSiStr", "Options", "AutoChckUpdates", AutoChckUpdates)
@@ -378,7 +378,7 @@ Nxt2:
         AutoChckUpdatesLast = Now
     End Sub
 
-    Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
         On Error Resume Next
         CheckSoundTime()
         ' CheckSoundTime sets WrongSoundTime. When it is set, the click is ignored.
@@ -408,7 +408,7 @@ Nxt2:
         SelectExportEnabled()
     End Sub
 
-    Private Sub HScrollBar1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HScrollBar1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar1.Click
 
     End Sub
 
@@ -416,7 +416,7 @@ Nxt2:
     ''' The scroll bar and SpinEdit1 set each other, so one change runs both handlers and saves the
     ''' same opacity value.
     ''' </summary>
-    Private Sub HScrollBar1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HScrollBar1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar1.ValueChanged
         'Exit if the program is starting
         If AppStarting Then Exit Sub
 
@@ -445,7 +445,7 @@ Nxt2:
 a:
     End Sub
 
-    Private Sub SimpleButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton5.Click
         CheckSoundTime()
         If WrongSoundTime Then Exit Sub
 
@@ -462,7 +462,7 @@ a:
     ''' <summary>
     ''' Escape hides the form rather than closing it.
     ''' </summary>
-    Private Sub frmSettings_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmSettings_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         On Error Resume Next
 
         'Display help if F1
@@ -488,11 +488,11 @@ a:
         End If
     End Sub
 
-    Private Sub PictureEdit1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureEdit1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureEdit1.EditValueChanged
 
     End Sub
 
-    Private Sub PictureEdit1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureEdit1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureEdit1.Click
         'Ignore Click if the About box is displayed
         If AboutScreenDisplayed Then Exit Sub
 

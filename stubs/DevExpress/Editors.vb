@@ -199,6 +199,10 @@ Namespace DevExpress.XtraEditors
                 Checked = CBool(value)
             End Set
         End Property
+
+        Protected Overrides Sub OnCheckedChanged(e As EventArgs)
+            If Not Properties.IsLoading Then MyBase.OnCheckedChanged(e)
+        End Sub
     End Class
 
     ''' <summary>A drop-down list whose items are Properties.Items.</summary>
@@ -241,7 +245,11 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
-            RaiseEvent EditValueChanged(Me, e)
+            If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, e)
+        End Sub
+
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            If Not Properties.IsLoading Then MyBase.OnSelectedIndexChanged(e)
         End Sub
     End Class
 
@@ -291,7 +299,7 @@ Namespace DevExpress.XtraEditors
             End If
             _old = Text
             MyBase.OnTextChanged(e)
-            RaiseEvent EditValueChanged(Me, e)
+            If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, e)
         End Sub
     End Class
 
@@ -349,15 +357,18 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Protected Overrides Sub OnValueChanged(e As EventArgs)
+            If Properties.IsLoading Then Exit Sub
             MyBase.OnValueChanged(e)
             RaiseEvent EditValueChanged(Me, e)
         End Sub
     End Class
 
-    ''' <summary>A time of day, edited as hours and minutes.</summary>
+    ''' <summary>A time of day, edited as hours and minutes; Time keeps any date, such as the 1 January 0001 of #9:00 AM#.</summary>
     Public Class TimeEdit
         Inherits DateTimePicker
         Private _ttc As ToolTipController
+        Private _time As Date
+        Private _setting As Boolean
         Public ReadOnly Property Properties As RepositoryItemTextEdit
         Public Property ToolTip As String
         Public Property ToolTipTitle As String
@@ -382,25 +393,31 @@ Namespace DevExpress.XtraEditors
 
         Public Property Time As Date
             Get
-                Return Value
+                Return _time
             End Get
             Set(value As Date)
-                Me.Value = value
+                _time = value
+                _setting = True
+                Me.Value = Date.Today.Add(value.TimeOfDay)
+                _setting = False
+                If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
         Public Property EditValue As Object
             Get
-                Return Value
+                Return Time
             End Get
             Set(value As Object)
-                Me.Value = CDate(value)
+                Time = CDate(value)
             End Set
         End Property
 
         Protected Overrides Sub OnValueChanged(e As EventArgs)
             MyBase.OnValueChanged(e)
-            RaiseEvent EditValueChanged(Me, e)
+            If _setting Then Exit Sub
+            _time = _time.Date.Add(Value.TimeOfDay)
+            If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, e)
         End Sub
     End Class
 
@@ -434,7 +451,7 @@ Namespace DevExpress.XtraEditors
             Set(value As Object)
                 If TypeOf value Is Byte() Then value = System.Drawing.Image.FromStream(New IO.MemoryStream(CType(value, Byte())))
                 MyBase.Image = CType(value, Image)
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -513,7 +530,7 @@ Namespace DevExpress.XtraEditors
                 If value = _color Then Exit Property
                 _color = value
                 Invalidate()
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 

@@ -203,10 +203,15 @@ Namespace DevExpress.XtraEditors.Repository
             Owner.Invalidate()
         End Sub
 
+        ''' <summary>True between BeginInit and EndInit, while the designer sets the editor up: it raises no change events then.</summary>
+        Public ReadOnly Property IsLoading As Boolean
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _IsLoading = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _IsLoading = False
         End Sub
     End Class
 

@@ -29,6 +29,16 @@ Module Store
         Return f
     End Function
 
+    ''' <summary>Runs one tick of the gauge's Timer2, as its timer does.</summary>
+    Sub Tick(f As frmMain)
+        Handle(f, "Timer2_Tick")
+    End Sub
+
+    ''' <summary>Runs a form's private event handler, as its event does (for controls on hidden panels).</summary>
+    Sub Handle(form As Form, handler As String)
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty})
+    End Sub
+
     Function Setting(key As String) As String
         Return GetSetting("WiFiSiStr", "Options", key, "")
     End Function
