@@ -19,7 +19,7 @@ Class Dialogs
 
     Private Sub Answer(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-            If Not f.Modal Then Continue For
+            If Not f.Modal AndAlso f.GetType().Namespace <> "System.Windows.Forms" Then Continue For
             Dim message As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Seen.Add(f.Text & ": " & If(message Is Nothing, "", CStr(message.GetValue(f))))
             For Each c As Control In Controls(f)
