@@ -22,9 +22,9 @@ Public Class frmBalloon
 
         CheckEdit1.Checked = Not ShowTrayMessage
 
-        ' Bottom right of the working area, next to the notification area.
+        ' Bottom right of the working area, above a panel that does not reserve its space.
         Left = Screen.PrimaryScreen.WorkingArea.Right - Me.Width - 8
-        Top = Screen.PrimaryScreen.WorkingArea.Bottom - Me.Height - 8
+        Top = Screen.PrimaryScreen.WorkingArea.Bottom - Me.Height - 32
 
     End Sub
 

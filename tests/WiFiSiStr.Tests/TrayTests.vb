@@ -8,6 +8,7 @@ Public Class TrayTests
         SelLanguage()
         ShowTrayMessage = True
         TrayIconAnimate = True
+        MainWiFiSiStrScreenVisible = True
     End Sub
 
     ''' <summary>
@@ -37,15 +38,9 @@ Public Class TrayTests
         Return seen
     End Function
 
-    Private Function IconBytes(icon As Drawing.Icon) As Byte()
-        Using m As New MemoryStream
-            icon.Save(m)
-            Return m.ToArray()
-        End Using
-    End Function
-
-    Private Function TrayIcon(name As String) As Byte()
-        Return IconBytes(New Drawing.Icon(Path.Combine(Application.StartupPath, "Resource", "Icons", name & ".ico")))
+    ''' <summary>The icon frmMain loaded for a band (its WiFiSignal_ field); the shipped .ico files are all alike.</summary>
+    Private Function BandIcon(f As frmMain, name As String) As Drawing.Icon
+        Return GetType(frmMain).GetField("WiFiSignal_" & name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
     End Function
 
     <Fact>
@@ -69,12 +64,12 @@ Public Class TrayTests
     Public Sub TrayIconFollowsTheBandOfTheReading()
         Using f As frmMain = Store.NewGauge()
             f.DisplayTrayIcons(-63)
-            Assert.Equal(TrayIcon("wt6"), IconBytes(f.NotifyIcon1.Icon))
+            Assert.Same(BandIcon(f, "06"), f.NotifyIcon1.Icon)
             Assert.Equal("WiFi SiStr" & vbCrLf & "Signal Strength: -63dBm", f.NotifyIcon1.Text)
             f.DisplayTrayIcons(-95)
-            Assert.Equal(TrayIcon("wt1"), IconBytes(f.NotifyIcon1.Icon))
+            Assert.Same(BandIcon(f, "01"), f.NotifyIcon1.Icon)
             f.DisplayTrayIcons(0)
-            Assert.Equal(TrayIcon("wt_off"), IconBytes(f.NotifyIcon1.Icon))
+            Assert.Same(BandIcon(f, "Off"), f.NotifyIcon1.Icon)
             Assert.Equal("WiFi SiStr" & vbCrLf & "Signal Strength: No Signal", f.NotifyIcon1.Text)
         End Using
     End Sub
