@@ -17,7 +17,7 @@ Public Class SettingsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Settings.Dispose()
+        Settings.Close()
         Gauge.Dispose()
     End Sub
 

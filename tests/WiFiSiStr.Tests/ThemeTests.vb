@@ -154,8 +154,7 @@ Public Class ThemeFileTests
         s.Show()
         s.Load_Themes()
         s.TextEdit2.Text = folder
-        ' strSelPath is set by the folder dialog (SimpleButton9), which stays shut while the
-        ' window's Load is not joined.
+        ' strSelPath is set by the folder dialog (SimpleButton9), which a test cannot drive.
         GetType(frmSettings).GetField("strSelPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(s, folder)
         Return s
     End Function
@@ -197,6 +196,7 @@ Public Class ThemeFileTests
             s.TextEdit2.Text = _dir
             Click(s.SimpleButton8)
             Assert.Equal("Theme successfully Exported", s.Label21.Text)
+            s.Close()
         End Using
         Assert.Equal({Path.Combine(_dir, "Sunset.oblelin")}, Directory.GetFiles(_dir))
         Assert.Equal(Lines("Sunset"), File.ReadAllLines(Path.Combine(_dir, "Sunset.oblelin")))
@@ -213,6 +213,7 @@ Public Class ThemeFileTests
             End Using
             Assert.Equal("Theme successfully Imported", s.Label21.Text)
             Assert.Equal({"Other", "Sea"}, Enumerable.Range(0, s.CheckedListBoxControl1.ItemCount).Select(Function(i) CStr(s.CheckedListBoxControl1.Items(i).Value)))
+            s.Close()
         End Using
         Assert.Equal("2", Theme("Options", "UserThemesTotal"))
         Assert.Equal("Ann", Theme("Sea", "UserThemeAuthor"))
@@ -224,6 +225,7 @@ Public Class ThemeFileTests
             Using box As New Dialogs("Open", file)
                 s.ImportThemesNow()
             End Using
+            s.Close()
         End Using
         Assert.Equal("2", Theme("Options", "UserThemesTotal"))
         Assert.Equal("", Theme("Sea", "Leftover"))
@@ -259,6 +261,7 @@ Public Class ThemeFileTests
             Using box As New Dialogs("Open", file)
                 s.ImportThemesNow()
             End Using
+            s.Close()
         End Using
         Dim bySettings As String = Dump()
         Store.Clear()
