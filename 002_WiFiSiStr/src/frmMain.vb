@@ -700,10 +700,10 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
-        ' Height is pinned to the value captured when the field was initialised, held to the
-        ' MaximumSize height as Windows holds it (Mono does not), so width changes from
-        ' RefreshWiFiSize never alter it.
-        Me.Height = Math.Min(TempHeight, Me.MaximumSize.Height)
+        ' Once the designer has set MaximumSize, Height is pinned to the value captured when the
+        ' field was initialised, held to that maximum as Windows holds it (Mono does not), so width
+        ' changes from RefreshWiFiSize never alter it.
+        If Me.MaximumSize.Height > 0 Then Me.Height = Math.Min(TempHeight, Me.MaximumSize.Height)
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
