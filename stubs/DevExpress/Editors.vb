@@ -178,7 +178,9 @@ Namespace DevExpress.XtraEditors
         Public Property ToolTipTitle As String
         Public Property ToolTipIconType As ToolTipIconType
 
+        ''' <summary>The box shows its parent through, until its appearance gives it a colour.</summary>
         Public Sub New()
+            BackColor = Color.Transparent
             Properties = New RepositoryItemCheckEdit(Me)
         End Sub
 
