@@ -852,7 +852,7 @@ Public Class frmMain
             ' Shift the window one slot toward the end and put the newest sample in slot 1. Slots
             ' 1 to TempVal then hold the last TempVal readings, newest first, and once the window
             ' is full the oldest value in slot 60 is overwritten.
-            For i = TempVal - 1 To 2 Step -1
+            For i = TempVal To 2 Step -1
                 TempValAverage(i) = TempValAverage(i - 1)
             Next
             TempValAverage(1) = Rst
@@ -881,7 +881,7 @@ Public Class frmMain
         Else
             ' With a single sample there is nothing to shift or average, so the method returns
             ' before the average records are touched.
-            TempValAverage(i) = Rst
+            TempValAverage(1) = Rst
             Exit Sub
         End If
 
@@ -1562,7 +1562,7 @@ RTerror:
         Exit Sub
 NoExport:
 
-        sw.Close()
+        If sw IsNot Nothing Then sw.Close()
     End Sub
 
     Public Shared Sub Log(ByVal logMessage As String, ByVal w As System.IO.TextWriter, ByVal BasedOnAverage As Boolean)

@@ -32,4 +32,28 @@ Module Store
     Function Setting(key As String) As String
         Return GetSetting("WiFiSiStr", "Options", key, "")
     End Function
+
+    ''' <summary>Points the signal stand-in at a new file holding reading (Nothing: no adapter).</summary>
+    Function SignalFile(reading As String) As String
+        Dim path As String = IO.Path.GetTempFileName()
+        If reading IsNot Nothing Then File.WriteAllText(path, reading) Else File.Delete(path)
+        Environment.SetEnvironmentVariable("WIFISISTR_SIGNAL_FILE", path)
+        Return path
+    End Function
+
+    ''' <summary>Runs one Timer2 tick of the gauge, as the timer would.</summary>
+    Sub Tick(f As frmMain)
+        GetType(frmMain).GetMethod("Timer2_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Timer2, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Pumps messages until done() holds or ms milliseconds pass.</summary>
+    Function WaitFor(done As Func(Of Boolean), ms As Integer) As Boolean
+        Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+        While Not done()
+            If sw.ElapsedMilliseconds > ms Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Return True
+    End Function
 End Module
