@@ -73,7 +73,7 @@ Public Class frmUpdt
         For NPic = 1 To 8
             ' Only indexes 1 to 8 are filled, and each file number is one lower than its index.
             ' Pic_Path(7) is Update6.png.
-            Pic_Path(NPic) = Application.StartupPath & "\Resource\Pictures\Update" & Trim(Str(NPic - 1)) & ".png"
+            Pic_Path(NPic) = IO.Path.Combine(Application.StartupPath, "Resource", "Pictures", "Update" & Trim(Str(NPic - 1)) & ".png")
         Next NPic
 
         Label1.TextAlign = ContentAlignment.MiddleCenter

@@ -1,0 +1,109 @@
+''' <summary>Job 13 (update checks) and job 14 (news), through the update-server stand-in.</summary>
+Public Class UpdateTests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+    Private server As Diagnostics.Process
+    Private port As Integer
+
+    Public Sub New()
+        Store.Clear()
+        DefaultLang = "English"
+        IniLanguages()
+        SelLanguage()
+        LocalVersionID = "2.5.3421.19765"
+        IO.Directory.CreateDirectory(folder)
+        ' A free port, then the stand-in on it, reached the way the program's WebClient goes out.
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim exe As String = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(UpdateTests).Assembly.CodeBase).LocalPath), "UpdateServer.exe")
+        Dim psi As New Diagnostics.ProcessStartInfo("mono", """" & exe & """ " & port & " """ & folder & """")
+        psi.UseShellExecute = False
+        psi.RedirectStandardOutput = True
+        server = Diagnostics.Process.Start(psi)
+        server.StandardOutput.ReadLine()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & port)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopServer()
+        ChkUpdatesByUser = False
+    End Sub
+
+    Private Sub StopServer()
+        If Not server.HasExited Then server.Kill() : server.WaitForExit()
+    End Sub
+
+    Private Sub Serve(name As String, text As String)
+        IO.File.WriteAllText(IO.Path.Combine(folder, name), text)
+    End Sub
+
+    <Fact>
+    Public Sub ChckUpdtComparesDigitByDigit()
+        Assert.Equal("new", ChckUpdt(True, "2.5.3421.19766"))
+        Assert.Equal("2.5.3421.19766", UpdateVersionFound)
+        Assert.Equal("uptodate", ChckUpdt(True, "2.5.3421.19765"))
+        Assert.Equal("", UpdateVersionFound)
+        Assert.Equal("uptodate", ChckUpdt(True, "2.5.3421.19764"))
+        Assert.Equal("na", ChckUpdt(True, ""))
+    End Sub
+
+    <Fact>
+    Public Sub UserCheckShowsTheNewVersionAndCloses()
+        Serve("version.log", "2.5.3421.19766" & vbCrLf)
+        ChkUpdatesByUser = True
+        Dim f As New frmUpdt
+        f.Show()
+        Assert.Equal(LangStrings(66), f.Label1.Text)
+        Dim expected As String = LangStrings(28) & vbNewLine & vbNewLine & "2.5.3421.19766"
+        Assert.True(Store.WaitFor(Function() f.Label1.Text = expected, 10000))
+        Assert.True(f.HyperLinkEdit1.Visible)
+        f.SimpleButton4.PerformClick()
+        Assert.True(Store.WaitFor(Function() f.IsDisposed OrElse Not f.Visible, 5000))
+    End Sub
+
+    <Fact>
+    Public Sub UserCheckUpToDateAndUnreachable()
+        ChkUpdatesByUser = True
+        Using f As New frmUpdt
+            f.Show()
+            Serve("version.log", "2.5.3421.19765")
+            f.StartUpdChecking()
+            f.DisplayResults()
+            Assert.Equal(LangStrings(29), f.Label1.Text)
+            Assert.False(f.HyperLinkEdit1.Visible)
+            IO.File.Delete(IO.Path.Combine(folder, "version.log"))
+            f.StartUpdChecking()
+            f.DisplayResults()
+            Assert.Equal(LangStrings(27), f.Label1.Text)
+            StopServer()
+            f.StartUpdChecking()
+            f.DisplayResults()
+            Assert.Equal(LangStrings(27), f.Label1.Text)
+            Assert.False(UpdateMessageReached)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AutomaticCheckRecordsTheTimeAndOpensNothingWhenUpToDate()
+        Serve("version.log", "2.5.3421.19765")
+        AutoChckUpdates = True
+        AutoChckUpdatesLast = #1/1/2000#
+        ChckUpdateAtStart()
+        Assert.Equal("uptodate", ChckUpdateResult)
+        Assert.True(AutoChckUpdates)
+        Assert.True(AutoChckUpdatesLast > Now.AddMinutes(-1))
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(x) TypeOf x Is frmUpdt)
+    End Sub
+
+    <Fact>
+    Public Sub ReadNewsReturnsTheServedTextOrNothing()
+        Serve("news.txt", "Some news")
+        Assert.Equal("Some news", ReadNews())
+        StopServer()
+        Assert.Equal("", ReadNews())
+    End Sub
+
+End Class
