@@ -9,4 +9,4 @@ OUT=tests/WiFiSiStr.Tests/bin/Debug/net48
 cp -r ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/* $OUT/
 cp "002_WiFiSiStr/src/bin/Debug/net48/libwinmm.so" $OUT/
 export HOME=$(mktemp -d) MONO_IOMAP=all
-xvfb-run -a -s "-screen 0 1280x1024x24" mono $OUT/xunit.console.exe $OUT/WiFiSiStr.Tests.dll -parallel none "$@"
+xvfb-run -a -s "-screen 0 1280x1024x24" mono $OUT/xunit.console.exe $OUT/WiFiSiStr.Tests.dll -parallel none -noshadow "$@"
