@@ -33,6 +33,44 @@ Public Class StartTests
         Assert.Equal("", Store.Setting("UserAcceptEula"))
     End Sub
 
+    ''' <summary>Starts the program as the README does, as a process of its own with this test's settings store.</summary>
+    Private Shared Function StartCopy() As Process
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Return Process.Start(New ProcessStartInfo(Path.Combine(dir, "WiFi SiStr"), """" & Path.Combine(dir, "WiFi SiStr.exe") & """") With {.UseShellExecute = False})
+    End Function
+
+    ''' <summary>The X windows whose name matches, as xdotool finds them.</summary>
+    Private Shared Function Windows(name As String) As String()
+        Dim p As Process = Process.Start(New ProcessStartInfo("xdotool", "search --name """ & name & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim ids As String = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return ids.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    <Fact>
+    Public Sub ASecondCopyEndsUnlessMultiInstance()
+        Store.AcceptEula()
+        Dim first As Process = StartCopy()
+        Dim second As Process = Nothing
+        Try
+            Threading.Thread.Sleep(6000)
+            second = StartCopy()
+            Threading.Thread.Sleep(6000)
+            Assert.NotEmpty(Windows("^WiFi SiStr - v" & Store.ProgramVersion() & "$"))
+            Process.Start("xdotool", "mousemove --window " & Windows("^OK$")(0) & " 5 5 click 1").WaitForExit()
+            Assert.True(second.WaitForExit(5000))
+            Assert.False(first.HasExited)
+
+            SaveSetting("WiFiSiStr", "Options", "ChMultiInstance", True)
+            second = StartCopy()
+            Assert.False(second.WaitForExit(8000))
+        Finally
+            For Each p As Process In {first, second}
+                If p IsNot Nothing AndAlso Not p.HasExited Then p.Kill()
+            Next
+        End Try
+    End Sub
+
     <Fact>
     Public Sub GaugeSnapsToTheBordersAndSavesItsPlace()
         Using f As frmMain = Store.NewGauge()

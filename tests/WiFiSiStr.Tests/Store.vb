@@ -51,11 +51,6 @@ Module Store
         Return path
     End Function
 
-    ''' <summary>Runs one Timer2 tick of the gauge, as the timer would.</summary>
-    Sub Tick(f As frmMain)
-        GetType(frmMain).GetMethod("Timer2_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Timer2, EventArgs.Empty})
-    End Sub
-
     ''' <summary>Pumps messages until done() holds or ms milliseconds pass.</summary>
     Function WaitFor(done As Func(Of Boolean), ms As Integer) As Boolean
         Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
