@@ -107,7 +107,7 @@ Partial Public Class frmSettings
         CheckEdit31.Checked = SA_Use_Themes 'DisplayThemes
 
         TimeEdit1.Time = SA_DayStart
-        TimeEdit2.Time = SA_DayEnd
+        TimeEdit2.Time = #7:00 PM# 'not SA_DayEnd: TimeEdit1's handler has just set it from TimeEdit2
         ' SA_Limit_Low and SA_Limit_Up are both assigned above, before either spin edit. Their
         ' ValueChanged handlers then compare the new pair, -80 < -75, and no limits error is
         ' shown.

@@ -106,4 +106,49 @@ Public Class UpdateTests
         Assert.Equal("", ReadNews())
     End Sub
 
+    <Fact>
+    Public Sub AutomaticCheckShowsANewVersionAtOnce()
+        Serve("version.log", "2.5.3421.19766" & vbCrLf)
+        AutoChckUpdates = True
+        Dim before As DateTime = Now
+        Dim shown As String = Nothing
+        ' frmUpdt is shown modally: a timer notes its text and closes it once it has faded in.
+        Using closer As New Timer With {.Interval = 100}
+            AddHandler closer.Tick, Sub()
+                                        Dim f As frmUpdt = Application.OpenForms.OfType(Of frmUpdt)().FirstOrDefault()
+                                        If f Is Nothing Then Return
+                                        If shown Is Nothing Then shown = f.Label1.Text
+                                        If f.SimpleButton4.Enabled Then f.SimpleButton4.PerformClick()
+                                    End Sub
+            closer.Start()
+            ChckUpdateAtStart()
+        End Using
+        Assert.Equal(LangStrings(30) & vbNewLine & vbNewLine & "2.5.3421.19766", shown)
+        Assert.False(AutoChckUpdates)
+        Assert.True(AutoChckUpdatesLast >= before)
+    End Sub
+
+    <Fact>
+    Public Sub SettingsNewsButtonShowsSavesAndKeepsTheNews()
+        Serve("news.txt", "Some news")
+        Using s As New frmSettings
+            s.Show()
+            Store.Handle(s, "SimpleButton20_Click")
+            Assert.Equal(vbNewLine & "Some news", s.MemoEdit1.Text)
+            Assert.Equal("Some news", Store.Setting("LastOnlineNews"))
+            Assert.True(CDate(Store.Setting("LastOnlineNewsCheck")) > Now.AddMinutes(-1))
+            Assert.Equal("Last Online Check " & Store.Setting("LastOnlineNewsCheck"), s.Label36.Text)
+            s.Close()
+        End Using
+        StopServer()
+        Using s As New frmSettings
+            s.Show()
+            Assert.Equal(vbNewLine & "Some news", s.MemoEdit1.Text)
+            Store.Handle(s, "SimpleButton20_Click")
+            Assert.Equal(vbNewLine & vbNewLine & "WiFi SiStr couldn't reach the server." & vbNewLine & vbNewLine & "Check your Internet connection, your security settings or try again later...", s.MemoEdit1.Text)
+            Assert.Equal("Some news", Store.Setting("LastOnlineNews"))
+            s.Close()
+        End Using
+    End Sub
+
 End Class
