@@ -398,6 +398,7 @@ Namespace DevExpress.XtraEditors
                 Return _time
             End Get
             Set(value As Date)
+                If value = _time Then Exit Property
                 _time = value
                 _setting = True
                 Me.Value = Date.Today.Add(value.TimeOfDay)

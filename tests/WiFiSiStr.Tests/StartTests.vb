@@ -55,8 +55,7 @@ Public Class StartTests
         Try
             Threading.Thread.Sleep(6000)
             second = StartCopy()
-            Threading.Thread.Sleep(6000)
-            Assert.NotEmpty(Windows("^WiFi SiStr - v" & Store.ProgramVersion() & "$"))
+            Assert.True(Store.WaitFor(Function() Windows("^WiFi SiStr - v" & Store.ProgramVersion() & "$").Length > 0, 20000))
             Process.Start("xdotool", "mousemove --window " & Windows("^OK$")(0) & " 5 5 click 1").WaitForExit()
             Assert.True(second.WaitForExit(5000))
             Assert.False(first.HasExited)
