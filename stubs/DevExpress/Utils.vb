@@ -141,7 +141,7 @@ Namespace DevExpress.Utils
     Public Class ToolTipController
         Inherits Component
 
-        Private ReadOnly _tip As New ToolTip With {.OwnerDraw = True}
+        Private ReadOnly _tip As New ToolTip With {.OwnerDraw = True, .ShowAlways = True}
         Private ReadOnly _titles As New Hashtable
         Private ReadOnly _texts As New Hashtable
         Private Const Pad As Integer = 4
