@@ -26,7 +26,7 @@ Public Class WFs
             Next
 
         Catch ex As Exception
-            dbl_strength = 0
+            ' WMI could not be asked: the reading stays 0.
         End Try
 
         Return dbl_strength

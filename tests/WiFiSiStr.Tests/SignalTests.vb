@@ -3,10 +3,7 @@ Public Class SignalTests
     Implements IDisposable
 
     Public Sub New()
-        Store.Clear()
-        DefaultLang = "English"
-        IniLanguages()
-        SelLanguage()
+        Store.FirstStart()
         MainWiFiSiStrScreenVisible = True
         MainPB_MinimalValue = -100
         RefreshSpeed = 2

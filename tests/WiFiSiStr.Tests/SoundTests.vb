@@ -9,10 +9,7 @@ Public Class SoundTests
     Private ReadOnly heardFile As String = IO.Path.GetTempFileName()
 
     Public Sub New()
-        Store.Clear()
-        DefaultLang = "English"
-        IniLanguages()
-        SelLanguage()
+        Store.FirstStart()
         MainWiFiSiStrScreenVisible = True
         WExport_Use = False
         TempVal = 0

@@ -2,10 +2,7 @@
 Public Class StartTests
 
     Public Sub New()
-        Store.Clear()
-        DefaultLang = "English"
-        IniLanguages()
-        SelLanguage()
+        Store.FirstStart()
     End Sub
 
     <Fact>

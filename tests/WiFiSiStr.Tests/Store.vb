@@ -10,6 +10,14 @@ Module Store
         Next
     End Sub
 
+    ''' <summary>An empty store and the English texts, as at a first start.</summary>
+    Sub FirstStart()
+        Clear()
+        DefaultLang = "English"
+        IniLanguages()
+        SelLanguage()
+    End Sub
+
     ''' <summary>Records the EULA as accepted for this version, so frmMain starts without the dialog.</summary>
     Sub AcceptEula()
         EulaAgree(True)

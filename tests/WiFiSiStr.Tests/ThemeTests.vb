@@ -2,10 +2,7 @@
 Public Class ThemeTests
 
     Public Sub New()
-        Store.Clear()
-        DefaultLang = "English"
-        IniLanguages()
-        SelLanguage()
+        Store.FirstStart()
         UserThemeChanged = False
         UserThemeBisChanged = False
     End Sub

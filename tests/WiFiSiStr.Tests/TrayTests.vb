@@ -2,10 +2,7 @@
 Public Class TrayTests
 
     Public Sub New()
-        Store.Clear()
-        DefaultLang = "English"
-        IniLanguages()
-        SelLanguage()
+        Store.FirstStart()
         ShowTrayMessage = True
         TrayIconAnimate = True
         MainWiFiSiStrScreenVisible = True

@@ -7,10 +7,7 @@ Public Class UpdateTests
     Private port As Integer
 
     Public Sub New()
-        Store.Clear()
-        DefaultLang = "English"
-        IniLanguages()
-        SelLanguage()
+        Store.FirstStart()
         LocalVersionID = "2.5.3421.19765"
         IO.Directory.CreateDirectory(folder)
         ' A free port, then the stand-in on it, reached the way the program's WebClient goes out.
