@@ -266,7 +266,7 @@ Partial Public Class Form3
         Me.ComboBoxEdit10.Properties.AppearanceFocused.Options.UseForeColor = True
         Me.ComboBoxEdit10.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
         Me.ComboBoxEdit10.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.ComboBoxEdit10.Properties.Items.AddRange(New Object() {"Broken", "Solid"})
+        Me.ComboBoxEdit10.Properties.Items.AddRange(New Object() {"Solid", "Broken"})
         Me.ComboBoxEdit10.Properties.LookAndFeel.SkinName = "Coffee"
         Me.ComboBoxEdit10.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
         Me.ComboBoxEdit10.Properties.LookAndFeel.UseDefaultLookAndFeel = False

@@ -32,8 +32,8 @@ Partial Public Class Form3
         PanelControl1.Appearance.BackColor2 = UserColor(2)
         ' Only "0" and "1" change the progress style. Any other value leaves the current style as
         ' it is.
-        If SelectedStyle = "0" Then ProgressBarControl1.Properties.ProgressViewStyle = DevExpress.XtraEditors.Controls.ProgressViewStyle.Gradient
-        If SelectedStyle = "1" Then ProgressBarControl1.Properties.ProgressViewStyle = DevExpress.XtraEditors.Controls.ProgressViewStyle.Solid
+        If SelectedStyle = "0" Then ProgressBarControl1.Properties.ProgressViewStyle = DevExpress.XtraEditors.Controls.ProgressViewStyle.Solid
+        If SelectedStyle = "1" Then ProgressBarControl1.Properties.ProgressViewStyle = DevExpress.XtraEditors.Controls.ProgressViewStyle.Broken
         '\\\
         ComboBoxEdit10.Enabled = CheckEdit3.Checked
         ' Val returns 0 for text that does not start with a number, so an unreadable style selects

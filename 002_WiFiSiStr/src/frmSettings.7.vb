@@ -94,8 +94,8 @@ Partial Public Class frmSettings
         ComboBoxEdit3.Properties.Items.Clear()
         ' Clear comes first so a repeat call does not append a second copy of the two style names.
         ComboBoxEdit3.Properties.Items.BeginUpdate()
-        ComboBoxEdit3.Properties.Items.Add(LangStrings(59))
         ComboBoxEdit3.Properties.Items.Add(LangStrings(60))
+        ComboBoxEdit3.Properties.Items.Add(LangStrings(59))
         ComboBoxEdit3.Properties.Items.EndUpdate()
         ' The selection must be set after the items are added. Val turns non-numeric text into 0,
         ' which selects the first style; only 0 and 1 exist.
@@ -119,8 +119,7 @@ Partial Public Class frmSettings
         End If
 
         HScrollBar1.Enabled = GetSetting("WiFiSiStr", "Options", "UseTransparency", False)
-        ' Visibility follows the UseSlider variable, not the CheckEdit16 box just loaded from the
-        ' registry.
+        UseSlider = CheckEdit16.Checked
         HScrollBar1.Visible = UseSlider
 
         CheckEdit18.Checked = UseOpaqueonHover
@@ -280,7 +279,7 @@ Partial Public Class frmSettings
         CheckEdit1.Checked = WShowTips
         CheckEdit10.Checked = GetSetting("WiFiSiStr", "Options", "WRunAtStart", True)
         CheckEdit2.Checked = ValVisibl
-        CheckEdit15.Checked = GetSetting("WiFiSiStr", "Options", "AutoChckUpdates", True)
+        CheckEdit15.Checked = GetSetting("WiFiSiStr", "Options", "AutoChckUpdates", False)
 
         CheckEdit19.Checked = WExport_Use
         CheckEdit22.Checked = WExport_Average

@@ -575,6 +575,7 @@ Namespace DevExpress.XtraEditors
         Inherits CheckedListBox
         Implements ISupportInitialize
         Private _ttc As ToolTipController
+        Private _storing As Boolean
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public Shadows ReadOnly Property Items As CheckedListBoxItemCollection
@@ -620,8 +621,13 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>Raises ItemCheck once the new state is stored, as DevExpress does (Windows Forms raises it before).</summary>
         Protected Overrides Sub OnItemCheck(e As System.Windows.Forms.ItemCheckEventArgs)
+            If _storing Then Return
             MyBase.OnItemCheck(e)
+            _storing = True
+            SetItemCheckState(e.Index, e.NewValue)
+            _storing = False
             RaiseEvent ItemCheck(Me, New Controls.ItemCheckEventArgs(e.Index, e.NewValue))
         End Sub
     End Class

@@ -9,6 +9,7 @@ Public Class SettingsTests
         Store.Clear()
         SaveSetting("WiFiSiStr", "Options", "DisplaySize", 1)
         SaveSetting("WiFiSiStr", "Options", "WShowTips", False)
+        SaveSetting("WiFiSiStr", "Options", "UseSlider", True)
         SelectedTheme = "0"
         Gauge = Store.NewGauge()
         Settings = New frmSettings
@@ -28,6 +29,9 @@ Public Class SettingsTests
         Assert.False(Settings.CheckEdit1.Checked)
         Assert.Equal(0, Settings.ComboBoxEdit2.SelectedIndex)
         Assert.Equal(17, Settings.ComboBoxEdit1.Properties.Items.Count)
+        Assert.True(Settings.HScrollBar1.Visible)
+        Assert.False(Settings.CheckEdit15.Checked)
+        Assert.Equal(Gauge.ProgressBarControl1.Properties.ProgressViewStyle.ToString(), Settings.ComboBoxEdit3.Text)
     End Sub
 
     <Fact>

@@ -69,9 +69,15 @@ Public Class ThemeTests
 
     <Fact>
     Public Sub EditorKeepsTheStyleAndResets()
+        SelectedStyle = "0"
         Using f As Form3 = NewEditor()
+            Assert.Equal("Solid", f.ComboBoxEdit10.Text)
+            Assert.Equal(DevExpress.XtraEditors.Controls.ProgressViewStyle.Solid, f.ProgressBarControl1.Properties.ProgressViewStyle)
             f.CheckEdit3.Checked = True
             Assert.True(f.ComboBoxEdit10.Enabled)
+            f.ComboBoxEdit10.SelectedIndex = 1
+            Assert.Equal("Broken", f.ComboBoxEdit10.Text)
+            Assert.Equal(DevExpress.XtraEditors.Controls.ProgressViewStyle.Broken, f.ProgressBarControl1.Properties.ProgressViewStyle)
             f.ComboBoxEdit10.SelectedIndex = 0
             SaveAs(f, "Styled")
             Assert.Equal("True", Theme("Styled", "Include_User_Style"))
@@ -181,6 +187,9 @@ Public Class ThemeFileTests
                 Assert.Equal("WiFi SiStr - Export User Themes: You must select one or more themes in the list in order to use this option.", box.Seen.Single())
             End Using
             Assert.Empty(Directory.GetFiles(_dir))
+            Click(s.SimpleButton10)
+            Assert.Equal("2 themes on 2 selected", s.Label47.Text)
+            Click(s.SimpleButton12)
             For i As Integer = 0 To 1
                 If CStr(s.CheckedListBoxControl1.Items(i).Value) = "Sunset" Then s.CheckedListBoxControl1.Items(i).CheckState = CheckState.Checked
             Next

@@ -95,7 +95,7 @@ Public Class TrayTests
         TTabFont = Drawing.Color.Crimson
         Using a As New frmAbout
             a.Show()
-            Assert.Equal("v" & ChVersion, a.Label3.Text)
+            Assert.Equal("v2.5.3.1", a.Label3.Text)
             Assert.Contains("Version: " & Store.ProgramVersion(), a.Label1.Text)
             Assert.Contains(ChEdition, a.Label1.Text)
             Assert.Contains(CodeID, a.Label1.Text)
