@@ -59,6 +59,12 @@ Public Class Eula
     Private Sub eula_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim LangListCont As Integer
 
+        ' The designer's client size again, with the controls where the designer put them: Mono
+        ' shrinks a FixedSingle form without a control box by its caption and borders (Windows
+        ' keeps it), which cut off the bottom row.
+        Me.SuspendLayout()
+        Me.ClientSize = New System.Drawing.Size(476, 421)
+        Me.ResumeLayout(False)
         Me.Text = "WiFi SiStr v" + ChVersion + " - " + "EULA"
 
         ComboBoxEdit1.Properties.Items.Clear()

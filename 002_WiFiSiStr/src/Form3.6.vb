@@ -111,6 +111,12 @@ Partial Public Class Form3
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Raised while this window is open and cleared in Form3_Closing.
         UserThemesDisplayed = True
+        ' The designer's client size again, with the controls where the designer put them: Mono
+        ' shrinks a FixedSingle form without a control box by its caption and borders (Windows
+        ' keeps it), which cut off the bottom row.
+        Me.SuspendLayout()
+        Me.ClientSize = New System.Drawing.Size(434, 537)
+        Me.ResumeLayout(False)
         '\\\
         Me.Text = LangStrings(31)
         ' The version text comes from the running assembly's product version.

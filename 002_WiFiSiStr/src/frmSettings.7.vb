@@ -268,6 +268,12 @@ Partial Public Class frmSettings
         ' MAJaffichage must run before the CheckReset calls, because it fills the texts and the
         ' style list that those values go into.
         SettingsScreenDisplayed = True
+        ' The designer's client size again, with the controls where the designer put them: Mono
+        ' shrinks a FixedSingle form without a control box by its caption and borders (Windows
+        ' keeps it), which cut off the bottom row.
+        Me.SuspendLayout()
+        Me.ClientSize = New System.Drawing.Size(510, 433)
+        Me.ResumeLayout(False)
         Call MAJaffichage()
         Call CheckReset()
 

@@ -24,6 +24,8 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub LoadShowsTheStoredOptions()
+        Assert.Equal(New Drawing.Size(510, 433), Settings.ClientSize)
+        Assert.Equal(394, Settings.PanelControl2.Top)
         Assert.True(Settings.CheckEdit3.Checked)
         Assert.False(Settings.CheckEdit4.Checked Or Settings.CheckEdit5.Checked)
         Assert.False(Settings.CheckEdit1.Checked)

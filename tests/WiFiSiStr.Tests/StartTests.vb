@@ -9,6 +9,8 @@ Public Class StartTests
     Public Sub EulaListsTheLanguagesAndAgreeRecordsAcceptance()
         Using f As New Eula
             f.Show()
+            Assert.Equal(New Drawing.Size(476, 421), f.ClientSize)
+            Assert.Equal(New Drawing.Point(342, 396), f.Button1.Location)
             Assert.Equal(17, f.ComboBoxEdit1.Properties.Items.Count)
             f.ComboBoxEdit1.SelectedIndex = Array.IndexOf(LangListEng, "French") - 1
             Assert.Equal("French", Store.Setting("DefaultLang"))

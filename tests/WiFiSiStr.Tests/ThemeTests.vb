@@ -71,6 +71,8 @@ Public Class ThemeTests
     Public Sub EditorKeepsTheStyleAndResets()
         SelectedStyle = "0"
         Using f As Form3 = NewEditor()
+            Assert.Equal(New Size(434, 537), f.ClientSize)
+            Assert.Equal(New Point(290, 506), f.SimpleButton1.Location)
             Assert.Equal("Solid", f.ComboBoxEdit10.Text)
             Assert.Equal(DevExpress.XtraEditors.Controls.ProgressViewStyle.Solid, f.ProgressBarControl1.Properties.ProgressViewStyle)
             f.CheckEdit3.Checked = True
