@@ -54,12 +54,15 @@ Public Class Form1
         mData = GetAllSettings("WiFiSiStr_User_Themes", "Names")
 
         ' A name already listed is imported again: its old section goes and the total stays.
-        For N = LBound(mData) To UBound(mData)
-            If Data(2) = mData(N, 0) Then
-                DeleteSetting("WiFiSiStr_User_Themes", Data(2))
-                GoTo Skip_Val
-            End If
-        Next N
+        ' With no name stored yet, GetAllSettings returns Nothing.
+        If mData IsNot Nothing Then
+            For N = LBound(mData) To UBound(mData)
+                If Data(2) = mData(N, 0) Then
+                    DeleteSetting("WiFiSiStr_User_Themes", Data(2))
+                    GoTo Skip_Val
+                End If
+            Next N
+        End If
 
         SaveSetting("WiFiSiStr_User_Themes", "Options", "UserThemesTotal", CStr(CDbl(GetSetting("WiFiSiStr_User_Themes", "Options", "UserThemesTotal", CStr(0))) + 1))
 

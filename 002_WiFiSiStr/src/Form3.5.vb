@@ -37,10 +37,10 @@ Partial Public Class Form3
         SaveSetting("WiFiSiStr_User_Themes", UserThemeName, "Align_Buttons", Align_Buttons)
         SaveSetting("WiFiSiStr_User_Themes", UserThemeName, "Align_Tips", Align_Tips)
 
-        ' These keys are written only when the flag is True. On load, a missing key reads as
-        ' False, so SelectedStyle keeps its current value.
+        ' The flag is always written, so a theme saved again without it no longer applies its old
+        ' style. The style is written only when the flag is True.
+        SaveSetting("WiFiSiStr_User_Themes", UserThemeName, "Include_User_Style", Include_User_Style)
         If Include_User_Style Then
-            SaveSetting("WiFiSiStr_User_Themes", UserThemeName, "Include_User_Style", Include_User_Style)
             SaveSetting("WiFiSiStr_User_Themes", UserThemeName, "SelectedStyle", ComboBoxEdit10.SelectedIndex)
         End If
 

@@ -85,6 +85,7 @@ Partial Public Class Form3
             Dim displayapropos As New frmAbout
             AboutScreenDisplayed = True
             displayapropos.ShowDialog()
+            displayapropos.Dispose()
             AboutScreenDisplayed = False
         End If
     End Sub
@@ -100,6 +101,7 @@ Partial Public Class Form3
         On Error Resume Next
         Dim displayapropos As New frmAbout
         displayapropos.ShowDialog()
+        displayapropos.Dispose()
     End Sub
 
     Private Sub TextEdit1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextEdit1.Validated

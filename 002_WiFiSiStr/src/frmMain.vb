@@ -797,8 +797,8 @@ Public Class frmMain
                 If SA_SignalDown = False Then
                     SA_SignalDown = True
                     If SA_DayOnly = True Then
-                        ' The window test compares the short-time strings from Format(Now, "t") as
-                        ' text, so SA_DayStart and SA_DayEnd must be stored in that same format.
+                        ' Compared with a Date, the short-time string from Format(Now, "t") is read
+                        ' back as a time of day, so the window test compares times, not text.
                         If Format(Now, "t") >= SA_DayStart And Format(Now, "t") <= SA_DayEnd Then PlayLowSound()
                     ElseIf SA_DayOnly = False Then
                         PlayLowSound()
@@ -1149,6 +1149,7 @@ Public Class frmMain
             Dim AboutScreenForm As New frmAbout()
             AboutScreenDisplayed = True
             AboutScreenForm.ShowDialog()
+            AboutScreenForm.Dispose()
             AboutScreenDisplayed = False
         End If
 
@@ -1355,6 +1356,7 @@ RTerror:
         Dim AboutScreenForm As New frmAbout()
         AboutScreenDisplayed = True
         AboutScreenForm.ShowDialog()
+        AboutScreenForm.Dispose()
         AboutScreenDisplayed = False
     End Sub
 

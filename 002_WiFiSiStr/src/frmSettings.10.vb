@@ -124,11 +124,13 @@ Err_Appl:
     End Sub
 
     Public Sub ImportThemesNow()
-        On Error Resume Next
+        ' A file that cannot be read, or that holds no name, stores nothing and the label says the
+        ' import failed.
+        On Error GoTo Err_Import
         Dim stra As String
 
         ' Slots 1 to 26 are used, one per key; slots 0 and 27 stay empty. Keys missing from the
-        ' file leave their slot empty, and that value is saved as empty.
+        ' file leave their slot Nothing, which SaveSetting refuses, so they are not stored.
         Dim Data(27) As String
         ' The dialog opens in the last saved export folder, or in strSelPath if none is saved.
         stra = GetSetting("WiFiSiStr", "Options", "strSelPath", strSelPath)
@@ -212,17 +214,22 @@ Err_Appl:
             Label21.Text = ""
             Exit Sub
         End If
+        ' The name is the theme's section, so a file without one stores nothing.
+        If Data(2) = "" Then GoTo Err_Import
+        On Error Resume Next
         mData = GetAllSettings("WiFiSiStr_User_Themes", "Names")
 
         ' A name already listed under "Names" means the theme is being imported again. Its old
         ' section is deleted first, so no keys from the earlier copy survive, and the total is not
-        ' raised.
-        For N = LBound(mData) To UBound(mData)
-            If Data(2) = mData(N, 0) Then
-                DeleteSetting("WiFiSiStr_User_Themes", Data(2))
-                GoTo Skip_Val
-            End If
-        Next N
+        ' raised. With no name stored yet, GetAllSettings returns Nothing.
+        If mData IsNot Nothing Then
+            For N = LBound(mData) To UBound(mData)
+                If Data(2) = mData(N, 0) Then
+                    DeleteSetting("WiFiSiStr_User_Themes", Data(2))
+                    GoTo Skip_Val
+                End If
+            Next N
+        End If
 
         ' Only a new name raises the stored total by one; "3" becomes "4".
         SaveSetting("WiFiSiStr_User_Themes", "Options", "UserThemesTotal", CStr(CDbl(GetSetting("WiFiSiStr_User_Themes", "Options", "UserThemesTotal", CStr(0))) + 1))
@@ -264,6 +271,13 @@ Skip_Val:
 
         Label21.Text = "Theme successfully Imported"
         Timer2.Interval = 5000
+        Timer2.Enabled = True
+        Exit Sub
+Err_Import:
+        ' The reader is Nothing when the file could not be opened.
+        If M_TextL IsNot Nothing Then M_TextL.Close()
+        Label21.Text = "There was an error during import." & vbNewLine & "Please try again..."
+        Timer2.Interval = 15000
         Timer2.Enabled = True
     End Sub
 

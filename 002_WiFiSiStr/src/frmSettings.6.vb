@@ -88,7 +88,7 @@ Partial Public Class frmSettings
         '
         'OpenFileDialog3
         '
-        Me.OpenFileDialog3.DefaultExt = "log"
+        Me.OpenFileDialog3.DefaultExt = "wav"
         Me.OpenFileDialog3.Filter = "WiFi SiStr sound files (*.wav)|*.wav"
         Me.OpenFileDialog3.RestoreDirectory = True
         Me.OpenFileDialog3.Title = "Select a sound file..."

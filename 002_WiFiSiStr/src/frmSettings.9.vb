@@ -483,6 +483,7 @@ a:
             ' are ignored meanwhile.
             AboutScreenDisplayed = True
             Box.ShowDialog()
+            Box.Dispose()
 
             AboutScreenDisplayed = False
         End If
@@ -500,6 +501,7 @@ a:
         AboutandBalloonColors()
         Dim Box As New frmAbout
         Box.ShowDialog()
+        Box.Dispose()
     End Sub
 
     Private Sub ComboBoxEdit2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)

@@ -111,7 +111,10 @@ Public Class frmUpdt
 
         'Display next image
         Application.DoEvents()
+        Dim OldImage As Image = PictureEdit1.Image
         PictureEdit1.Image = Image.FromFile(Pic_Path(SelectedImage))
+        ' The picture shown until now is released with its file.
+        If OldImage IsNot Nothing Then OldImage.Dispose()
 
         ' NTNewnum is 1 or 2, so the animation skips ahead by one or two pictures. NewTime is 150
         ' to 300 ms, for example Rnd() = 0.5 gives 225.
@@ -158,11 +161,13 @@ Public Class frmUpdt
 
             Dim File As String = "http://www.talrino.be/dn_apps/wifisis/version.log"
 
-            Dim myWebClient1 As New WebClient()
+            Dim RemoteFile5 As Byte()
 
             ' Download the Web resource.
 
-            Dim RemoteFile5 As Byte() = myWebClient1.DownloadData(File)
+            Using myWebClient1 As New WebClient()
+                RemoteFile5 = myWebClient1.DownloadData(File)
+            End Using
 
             Application.DoEvents()
 
@@ -316,11 +321,12 @@ L0:
 
     Private Sub frmUpdt_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' Closing is cancelled until the button or the link has set ClosingWinAllowed and nothing
-        ' is still running.
+        ' is still running. Only a close that goes ahead disposes the form.
         If CreatingUpdate Or Timer3.Enabled Or Timer4.Enabled Or UpdateMessageChecking Or Not ClosingWinAllowed Then
             e.Cancel = True
+        Else
+            Me.Dispose()
         End If
-        Me.Dispose()
     End Sub
 
     Private Sub HyperLinkEdit1_OpenLink(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles HyperLinkEdit1.OpenLink

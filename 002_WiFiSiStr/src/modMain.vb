@@ -2072,8 +2072,8 @@ ErrHandler:
         Loop While i <> 0
         If start > 0 Then
             For i = 1 To total
-                If i = 1 Then verStr = Mid(tmp, 1, marker(i + 1) - 1) & "."
-                If i > 1 And i < total Then verStr = verStr & Mid(tmp, marker(i) + 1, 1) & "."
+                If i = 1 Then verStr = Mid(tmp, 1, marker(i) - 1) & "."
+                If i > 0 And i < total Then verStr = verStr & Mid(tmp, marker(i) + 1, 1) & "."
                 If i > 0 And i = total Then verStr = verStr & Mid(tmp, marker(i) + 1, 1)
             Next
         End If

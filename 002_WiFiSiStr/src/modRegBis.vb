@@ -50,15 +50,16 @@ Module modRegBis
 
     ''' <summary>
     ''' Walks a path such as "A\B\C" one level at a time: it opens "A", then recurses with "B\C".
-    ''' Keys are opened read-only. If any level is missing, Nothing is passed down and Nothing is
-    ''' returned.
+    ''' Keys are opened read-only, and each level is closed once the next one is open. If any
+    ''' level is missing, Nothing is passed down and Nothing is returned.
     ''' </summary>
     Private Function fnGetSubKey(ByVal regKey As RegistryKey, ByVal strKey As String) As Microsoft.Win32.RegistryKey
         If regKey Is Nothing Then
             fnGetSubKey = Nothing
         ElseIf InStr(strKey, "\") > 0 Then
-            fnGetSubKey = regKey.OpenSubKey(Left(strKey, InStr(strKey, "\") - 1))
-            fnGetSubKey = fnGetSubKey(fnGetSubKey, Mid(strKey, InStr(strKey, "\") + 1))
+            Dim subKey As RegistryKey = regKey.OpenSubKey(Left(strKey, InStr(strKey, "\") - 1))
+            fnGetSubKey = fnGetSubKey(subKey, Mid(strKey, InStr(strKey, "\") + 1))
+            If subKey IsNot Nothing Then subKey.Close()
         Else
             fnGetSubKey = regKey.OpenSubKey(strKey)
         End If
@@ -71,14 +72,17 @@ Module modRegBis
     Private Function fnGetAddSubKey(ByVal regKey As RegistryKey, ByVal strKey As String) As Microsoft.Win32.RegistryKey
         If InStr(strKey, "\") > 0 Then
             If fnSubKeyExist(regKey, Left(strKey, InStr(strKey, "\") - 1)) Then
-                fnGetAddSubKey = regKey.OpenSubKey(Left(strKey, InStr(strKey, "\") - 1), True)
-                fnGetAddSubKey = fnGetAddSubKey(fnGetAddSubKey, Mid(strKey, InStr(strKey, "\") + 1))
+                Dim subKey As RegistryKey = regKey.OpenSubKey(Left(strKey, InStr(strKey, "\") - 1), True)
+                fnGetAddSubKey = fnGetAddSubKey(subKey, Mid(strKey, InStr(strKey, "\") + 1))
+                subKey.Close()
             Else
-                fnGetAddSubKey = regKey.CreateSubKey(Left(strKey, InStr(strKey, "\") - 1))
-                fnGetAddSubKey = fnGetAddSubKey(fnGetAddSubKey, Mid(strKey, InStr(strKey, "\") + 1))
+                Dim subKey As RegistryKey = regKey.CreateSubKey(Left(strKey, InStr(strKey, "\") - 1))
+                fnGetAddSubKey = fnGetAddSubKey(subKey, Mid(strKey, InStr(strKey, "\") + 1))
+                subKey.Close()
             End If
         Else
             fnGetAddSubKey = regKey.OpenSubKey(strKey)
+            If fnGetAddSubKey IsNot Nothing Then fnGetAddSubKey.Close()
             If fnSubKeyExist(regKey, strKey) Then
                 fnGetAddSubKey = regKey.OpenSubKey(strKey, True)
             Else
@@ -100,6 +104,7 @@ Module modRegBis
         Try
             Dim va As String
             va = regKey.GetValue(strItem)
+            regKey.Close()
             fnGetRegKey = va
         Catch ex As Exception
             fnGetRegKey = ""
@@ -119,6 +124,7 @@ Module modRegBis
                 regKey = fnGetAddSubKey(Registry.LocalMachine, strKey)
         End Select
         regKey.SetValue(strItem, strVal)
+        regKey.Close()
     End Function
 
 End Module

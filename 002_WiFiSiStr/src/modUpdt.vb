@@ -21,39 +21,18 @@ Module modUpdt
         If SourceVal <> "" Then
 
             Dim LocalVer As String = LocalVersionID
-            Dim LocalVerNum As String = ""
 
             Dim WebVer As String = SourceVal
-            Dim WebVerNum As String = ""
 
-            Dim z As Integer
-
-            'Formatage de la variable LocalVer afin d`etre numerique
-
-            For z = 1 To Len(LocalVer)
-                If Mid(LocalVer, z, 1) = "." Then
-                Else
-                    LocalVerNum = LocalVerNum & Mid(LocalVer, z, 1)
-                End If
-            Next
-
-            'Formatage de la variable WebVer afin d`etre numerique
-
-            For z = 1 To Len(WebVer)
-                If Mid(WebVer, z, 1) = "." Then
-                Else
-                    WebVerNum = WebVerNum & Mid(WebVer, z, 1)
-                End If
-            Next
-
-            ' Comparaison
-            If Val(Trim(LocalVerNum)) < Val(Trim(WebVerNum)) Then
+            ' Comparaison, part by part, so 2.6 is newer than 2.5.3421.19765. A text that is no
+            ' version falls into PB.
+            If New Version(LocalVer) < New Version(WebVer) Then
 
                 ' UpdateVersionFound is filled only when a newer version is found.
                 UpdateVersionFound = SourceVal
 
                 ChckUpdt = "new"
-            ElseIf Val(Trim(LocalVerNum)) >= Val(Trim(WebVerNum)) Then
+            ElseIf New Version(LocalVer) >= New Version(WebVer) Then
 
                 ChckUpdt = "uptodate"
 
@@ -104,7 +83,7 @@ PB:
 
                 webVer = System.Text.Encoding.ASCII.GetString(fileBytes)
 
-                ' The line break is removed before comparing, because Val would stop at it.
+                ' The line break is removed before comparing.
                 webVer = Replace(webVer, vbCrLf, "", 1, -1, CompareMethod.Text)
 
                 ChckUpdt(True, webVer)

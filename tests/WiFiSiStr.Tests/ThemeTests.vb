@@ -238,6 +238,21 @@ Public Class ThemeFileTests
         Assert.Equal("2", Theme("Options", "UserThemesTotal"))
         Assert.Equal("", Theme("Sea", "Leftover"))
         Assert.Equal("-1001", Theme("Sea", "UserColor1"))
+
+        ' A file without a name, and one that cannot be opened (locked here), store nothing and say so.
+        Dim before As String = Dump()
+        Dim noName As String = Path.Combine(_dir, "Noname.oblelin")
+        IO.File.WriteAllLines(noName, Lines("Sea").Where(Function(l) Not l.StartsWith("thna=")))
+        Using s As frmSettings = NewSettings(_dir), locked As New FileStream(file, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            For Each name As String In {noName, file}
+                Using box As New Dialogs("Open", name)
+                    s.ImportThemesNow()
+                End Using
+                Assert.StartsWith("There was an error during import.", s.Label21.Text)
+            Next
+            s.Close()
+        End Using
+        Assert.Equal(before, Dump())
     End Sub
 
     ''' <summary>Form1 as the OBLELIN program starts it with a file name.</summary>

@@ -38,9 +38,10 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
-    Public Sub ChckUpdtComparesDigitByDigit()
+    Public Sub ChckUpdtComparesPartByPart()
         Assert.Equal("new", ChckUpdt(True, "2.5.3421.19766"))
         Assert.Equal("2.5.3421.19766", UpdateVersionFound)
+        Assert.Equal("new", ChckUpdt(True, "2.6"))
         Assert.Equal("uptodate", ChckUpdt(True, "2.5.3421.19765"))
         Assert.Equal("", UpdateVersionFound)
         Assert.Equal("uptodate", ChckUpdt(True, "2.5.3421.19764"))
@@ -54,6 +55,9 @@ Public Class UpdateTests
         Dim f As New frmUpdt
         f.Show()
         Assert.Equal(LangStrings(66), f.Label1.Text)
+        ' A close while the window fades in and checks is refused, and the window stays.
+        f.Close()
+        Assert.False(f.IsDisposed)
         Dim expected As String = LangStrings(28) & vbNewLine & vbNewLine & "2.5.3421.19766"
         Assert.True(Store.WaitFor(Function() f.Label1.Text = expected, 10000))
         Assert.True(f.HyperLinkEdit1.Visible)
