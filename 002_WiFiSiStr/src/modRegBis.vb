@@ -71,15 +71,14 @@ Module modRegBis
     ''' </summary>
     Private Function fnGetAddSubKey(ByVal regKey As RegistryKey, ByVal strKey As String) As Microsoft.Win32.RegistryKey
         If InStr(strKey, "\") > 0 Then
+            Dim subKey As RegistryKey
             If fnSubKeyExist(regKey, Left(strKey, InStr(strKey, "\") - 1)) Then
-                Dim subKey As RegistryKey = regKey.OpenSubKey(Left(strKey, InStr(strKey, "\") - 1), True)
-                fnGetAddSubKey = fnGetAddSubKey(subKey, Mid(strKey, InStr(strKey, "\") + 1))
-                subKey.Close()
+                subKey = regKey.OpenSubKey(Left(strKey, InStr(strKey, "\") - 1), True)
             Else
-                Dim subKey As RegistryKey = regKey.CreateSubKey(Left(strKey, InStr(strKey, "\") - 1))
-                fnGetAddSubKey = fnGetAddSubKey(subKey, Mid(strKey, InStr(strKey, "\") + 1))
-                subKey.Close()
+                subKey = regKey.CreateSubKey(Left(strKey, InStr(strKey, "\") - 1))
             End If
+            fnGetAddSubKey = fnGetAddSubKey(subKey, Mid(strKey, InStr(strKey, "\") + 1))
+            subKey.Close()
         Else
             fnGetAddSubKey = regKey.OpenSubKey(strKey)
             If fnGetAddSubKey IsNot Nothing Then fnGetAddSubKey.Close()
