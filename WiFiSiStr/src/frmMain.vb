@@ -10,9 +10,9 @@ Public Class frmMain
 
     Private ChFirstRun As Boolean = False
     Private AutoChckUpdatesCheckingNow As Boolean = False
-    Private Eteidr As Integer = 100
-    Private Eteidr2 As Integer = 100
-    Private Hauteur As Integer = 0
+    Private FadeOutOpacity As Integer = 100
+    Private HoverFadeOpacity As Integer = 100
+    Private FadeInOpacity As Integer = 0
     Private WiFiSignal_00 As Icon
     Private WiFiSignal_01 As Icon
     Private WiFiSignal_02 As Icon
@@ -89,12 +89,11 @@ Public Class frmMain
         WOnTop()
         WTips()
 
-        Dim WiNode As String = GetSetting("WiFiSiStr", "Options", "WRunAtStart", "")
         ' An empty WRunAtStart means no choice has been saved yet, so the app registers itself in
         ' the current user's Run key and records True. Later starts rewrite the entry from the
         ' saved flag, taking the path from Application.StartupPath. Turning it off writes an empty
         ' value rather than removing the entry.
-        If WiNode = "" Then
+        If GetSetting("WiFiSiStr", "Options", "WRunAtStart", "") = "" Then
             fnSaveRegKey(enRegRoot.HKEY_CURRENT_USER, "Software\Microsoft\Windows\CurrentVersion\Run\", "WiFiSiStr", Application.StartupPath & "\WiFi SiStr.exe")
             SaveSetting("WiFiSiStr", "Options", "WRunAtStart", True)
         Else
@@ -124,14 +123,14 @@ Public Class frmMain
             SaveSetting("WiFiSiStr", "Options", "MainWiFiSiStrScreenVisible", MainWiFiSiStrScreenVisible)
             ShowTrayMessage = True
             SaveSetting("WiFiSiStr", "Options", "ShowTrayMessage", ShowTrayMessage)
-            Dim AlreadyAcceptedBis As New Eula
+            Dim EulaForm As New Eula
             PrevInstanceSimple()
             ' End stops the process at once, without Closing handlers. That happens here when
             ' another instance is detected, and below when the EULA is declined.
             If DNAlreadyRun = True Then
                 End
             Else
-                AlreadyAcceptedBis.ShowDialog()
+                EulaForm.ShowDialog()
             End If
             If UserAcceptEula = False Then
                 End
@@ -164,11 +163,9 @@ Public Class frmMain
     ''' Any other value falls back to theme 0 and saves 0.
     ''' </summary>
     Public Sub ThemeDisplay()
-        Dim CurrentTheme As String = SelectedTheme
-
         ' Only the user theme sets its own gradient, so every other theme first restores the
         ' vertical gradients that theme 11 may have changed.
-        Select Case CurrentTheme
+        Select Case SelectedTheme
             Case Is = "11"
             Case Else
                 Me.PanelControl1.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
@@ -492,7 +489,7 @@ Public Class frmMain
             Me.Timer7.Enabled = False
             Me.Timer8.Enabled = False
 
-            Me.Eteidr2 = 100
+            Me.HoverFadeOpacity = 100
             WifiOpacity = GetSetting("WiFiSiStr", "Options", "MainFormOpacity", MainFormOpacity) / 100
             Me.Opacity = WifiOpacity
             OpaqueonHoverActive = False
@@ -502,7 +499,7 @@ Public Class frmMain
             Me.Timer7.Enabled = False
             Me.Timer8.Enabled = False
 
-            Me.Eteidr2 = 100
+            Me.HoverFadeOpacity = 100
             ' OpaqueonHoverDelay is in seconds; a value of 3 gives a 3000 ms wait before the fade
             ' back.
             Me.Timer7.Interval = OpaqueonHoverDelay * 1000
@@ -830,7 +827,7 @@ Public Class frmMain
     ''' written.
     ''' </summary>
     Public Sub CalcAverages(ByVal Rst As Double)
-        Dim RstAvar As Double, i As Integer
+        Dim RstSum As Double, i As Integer
         StatValNow = Rst
 
         ' Raw records are tested before TempVal is incremented, so they start on the 61st sample,
@@ -848,7 +845,7 @@ Public Class frmMain
         If TempVal < 60 Then
             TempVal = TempVal + 1
         End If
-        RstAvar = 0
+        RstSum = 0
         If TempVal > 1 Then
             ' Shift the window one slot toward the end and put the newest sample in slot 1. Slots
             ' 1 to TempVal then hold the last TempVal readings, newest first, and once the window
@@ -858,13 +855,13 @@ Public Class frmMain
             Next
             TempValAverage(1) = Rst
             For i = 1 To TempVal
-                RstAvar = RstAvar + TempValAverage(i)
+                RstSum = RstSum + TempValAverage(i)
             Next
             If TempVal >= 60 Then
                 ' The average is only published once 60 samples exist. For example, 60 readings of
                 ' -50 sum to -3000 and give -50. At the default 500 ms refresh that takes about 30
                 ' seconds.
-                StatValAverage = RstAvar / TempVal
+                StatValAverage = RstSum / TempVal
                 ' Average-based export follows the same once-per-second latch as raw export, but
                 ' nothing is written before the window holds 60 samples.
                 If WExport_Average = True And ExportedIsTrue = False Then
@@ -936,7 +933,7 @@ Public Class frmMain
 
         If Result < -1 Then
             ' The label shows the bar position, so the text matches what the bar draws.
-            Me.Label2.Text = CInt(Me.ProgressBarControl1.Position) & " dBm"
+            Me.Label2.Text = Me.ProgressBarControl1.Position & " dBm"
         End If
         If Result >= -1 Then
             Me.Label2.Text = "---"
@@ -1058,7 +1055,7 @@ Public Class frmMain
         End Select
 
         If SigStrength < -1 Then
-            DispText = "WiFi SiStr" & vbCrLf & "Signal Strength: " & CInt(SignalDisp) & "dBm"
+            DispText = "WiFi SiStr" & vbCrLf & "Signal Strength: " & SignalDisp & "dBm"
         ElseIf SigStrength >= -1 Then
             DispText = "WiFi SiStr" & vbCrLf & "Signal Strength: No Signal"
         End If
@@ -1138,7 +1135,7 @@ Public Class frmMain
             If UseTransparency = True Then
                 ' Starting the fade from MainFormOpacity instead of 100 avoids a jump to full
                 ' opacity. At 80 the fade takes 79 ticks of Timer5.
-                Eteidr = MainFormOpacity
+                FadeOutOpacity = MainFormOpacity
             End If
             Me.HidingToTray = True
             StartToTray()
@@ -1216,16 +1213,16 @@ Public Class frmMain
 
         ' Each Timer5 tick lowers opacity by 1 percent. At 1 or below the form is hidden and the
         ' tray icon takes over.
-        Eteidr = Eteidr - 1
-        Me.Opacity = Eteidr / 100
+        FadeOutOpacity = FadeOutOpacity - 1
+        Me.Opacity = FadeOutOpacity / 100
         System.Windows.Forms.Application.DoEvents()
 
-        If Eteidr <= 1 Then
+        If FadeOutOpacity <= 1 Then
             Me.Timer5.Enabled = False
             Me.Hide()
             ' Reset so the next fade to the tray starts from full opacity unless Escape sets a
             ' lower start again.
-            Eteidr = 100
+            FadeOutOpacity = 100
             Me.NotifyIcon1.Icon = WiFiSignal_Off
             Me.NotifyIcon1.Visible = True
             MainWiFiSiStrScreenVisible = False
@@ -1243,7 +1240,7 @@ Public Class frmMain
 RTerror:
         Me.Timer5.Enabled = False
         Me.Hide()
-        Eteidr = 100
+        FadeOutOpacity = 100
         Me.NotifyIcon1.Icon = WiFiSignal_Off
         Me.NotifyIcon1.Visible = True
         MainWiFiSiStrScreenVisible = False
@@ -1260,30 +1257,30 @@ RTerror:
         MainWiFiSiStrScreenVisible = True
         Me.NotifyIcon1.Visible = False
         Me.Show()
-        Hauteur = Hauteur + 1
-        Me.Opacity = Hauteur / 100
+        FadeInOpacity = FadeInOpacity + 1
+        Me.Opacity = FadeInOpacity / 100
         System.Windows.Forms.Application.DoEvents()
 
         If UseTransparency = True Then
             ' The fade ends on exact equality with MainFormOpacity, or with 100 when transparency
             ' is off, and only then does Timer2 resume polling.
-            If Hauteur = MainFormOpacity Then
+            If FadeInOpacity = MainFormOpacity Then
                 MainWiFiSiStrScreenVisible = True
                 SaveSetting("WiFiSiStr", "Options", "MainWiFiSiStrScreenVisible", MainWiFiSiStrScreenVisible)
                 Me.NotifyIcon1.Visible = False
                 Me.Timer6.Enabled = False
                 Me.Opacity = MainFormOpacity / 100
-                Hauteur = 0
+                FadeInOpacity = 0
                 Me.Timer2.Enabled = True
             End If
         Else
-            If Hauteur = 100 Then
+            If FadeInOpacity = 100 Then
                 MainWiFiSiStrScreenVisible = True
                 SaveSetting("WiFiSiStr", "Options", "MainWiFiSiStrScreenVisible", MainWiFiSiStrScreenVisible)
                 Me.NotifyIcon1.Visible = False
                 Me.Timer6.Enabled = False
                 Me.Opacity = 1
-                Hauteur = 0
+                FadeInOpacity = 0
                 Me.Timer2.Enabled = True
             End If
         End If
@@ -1300,7 +1297,7 @@ RTerror:
             Me.Opacity = 1
         End If
         Me.Timer6.Enabled = False
-        Hauteur = 0
+        FadeInOpacity = 0
         Me.Timer2.Enabled = True
     End Sub
 
@@ -1318,7 +1315,7 @@ RTerror:
         On Error Resume Next
         Me.NotifyIcon1.Visible = False
         If UseTransparency = True Then
-            Me.Hauteur = MainFormOpacity / 100
+            Me.FadeInOpacity = MainFormOpacity / 100
         End If
         Me.Timer6.Enabled = True
     End Sub
@@ -1456,7 +1453,7 @@ RTerror:
             On Error Resume Next
             Me.NotifyIcon1.Visible = False
             If UseTransparency = True Then
-                Me.Hauteur = MainFormOpacity / 100
+                Me.FadeInOpacity = MainFormOpacity / 100
             End If
             Me.Timer6.Enabled = True
         End If
@@ -1514,24 +1511,24 @@ RTerror:
 
     Private Sub Timer8_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer8.Tick
         Try
-            ' Timer8 lowers Eteidr2 by one percent per tick, from 100 down to the saved opacity.
+            ' Timer8 lowers HoverFadeOpacity by one percent per tick, from 100 down to the saved opacity.
             ' For example, a target of 80 takes 20 ticks of nominally 10 ms each.
-            Me.Eteidr2 = Me.Eteidr2 - 1
-            WifiOpacity = Me.Eteidr2 / 100
+            Me.HoverFadeOpacity = Me.HoverFadeOpacity - 1
+            WifiOpacity = Me.HoverFadeOpacity / 100
             Me.Opacity = WifiOpacity
             System.Windows.Forms.Application.DoEvents()
             ' The target is read from the saved setting, with MainFormOpacity used when none is
             ' stored.
-            If Me.Eteidr2 <= CDbl(GetSetting("WiFiSiStr", "Options", "MainFormOpacity", MainFormOpacity)) Then
+            If Me.HoverFadeOpacity <= CDbl(GetSetting("WiFiSiStr", "Options", "MainFormOpacity", MainFormOpacity)) Then
                 Me.Timer8.Enabled = False
-                Me.Eteidr2 = CInt(GetSetting("WiFiSiStr", "Options", "MainFormOpacity", MainFormOpacity))
+                Me.HoverFadeOpacity = CInt(GetSetting("WiFiSiStr", "Options", "MainFormOpacity", MainFormOpacity))
                 WifiOpacity = CDbl(GetSetting("WiFiSiStr", "Options", "MainFormOpacity", MainFormOpacity)) / 100
                 Me.Opacity = WifiOpacity
                 OpaqueonHoverActive = False
             End If
         Catch ex As Exception
             Me.Timer8.Enabled = False
-            Me.Eteidr2 = CInt(GetSetting("WiFiSiStr", "Options", "MainFormOpacity", MainFormOpacity))
+            Me.HoverFadeOpacity = CInt(GetSetting("WiFiSiStr", "Options", "MainFormOpacity", MainFormOpacity))
             WifiOpacity = CDbl(GetSetting("WiFiSiStr", "Options", "MainFormOpacity", MainFormOpacity)) / 100
             Me.Opacity = WifiOpacity
             OpaqueonHoverActive = False

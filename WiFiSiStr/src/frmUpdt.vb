@@ -9,8 +9,8 @@ Public Class frmUpdt
     Private Pic_Path(0 To 9) As String
     Private NPic As Integer
 
-    Dim Hauteur As Integer = 0
-    Dim Eteidr As Integer = 100
+    Dim FadeInOpacity As Integer = 0
+    Dim FadeOutOpacity As Integer = 100
 
     Dim CreatingUpdate As Boolean = True
 
@@ -116,13 +116,12 @@ Public Class frmUpdt
         ' The picture shown until now is released with its file.
         If OldImage IsNot Nothing Then OldImage.Dispose()
 
-        ' NTNewnum is 1 or 2, so the animation skips ahead by one or two pictures. NewTime is 150
-        ' to 300 ms, for example Rnd() = 0.5 gives 225.
-        Dim NTNewnum As Integer = CType(Int((2 * Rnd()) + 1), Integer)
-        Dim NewTime As Integer = CType(Int((151 * Rnd()) + 150), Integer)
+        ' PicStep is 1 or 2, so the animation skips ahead by one or two pictures. The interval is
+        ' 150 to 300 ms, for example Rnd() = 0.5 gives 225.
+        Dim PicStep As Integer = CType(Int((2 * Rnd()) + 1), Integer)
 
-        Timer3.Interval = NewTime
-        SelectedImage += NTNewnum
+        Timer3.Interval = CType(Int((151 * Rnd()) + 150), Integer)
+        SelectedImage += PicStep
         ' Cycles over Pic_Path(2) to Pic_Path(6). A step from 5 or 6 that goes past 6 wraps back
         ' to 2.
         If SelectedImage > 6 Then SelectedImage = 2
@@ -145,7 +144,7 @@ Public Class frmUpdt
         ' Cleared so that DisplayResults never shows the result of an earlier check.
         ChckUpdateResult = ""
 
-        If CStr(CheckConn.IsConnected()) <> "True" Then
+        If Not CheckConn.IsConnected() Then
 
             UpdateMessage = LangStrings(27)
 
@@ -159,19 +158,19 @@ Public Class frmUpdt
 
             Application.DoEvents()
 
-            Dim File As String = "http://www.talrino.be/dn_apps/wifisis/version.log"
+            Dim sourceUrl As String = "http://www.talrino.be/dn_apps/wifisis/version.log"
 
-            Dim RemoteFile5 As Byte()
+            Dim fileBytes As Byte()
 
             ' Download the Web resource.
 
             Using myWebClient1 As New WebClient()
-                RemoteFile5 = myWebClient1.DownloadData(File)
+                fileBytes = myWebClient1.DownloadData(sourceUrl)
             End Using
 
             Application.DoEvents()
 
-            Dim SiStrVer_version_infos As String = System.Text.Encoding.ASCII.GetString(RemoteFile5)
+            Dim SiStrVer_version_infos As String = System.Text.Encoding.ASCII.GetString(fileBytes)
 
             ' Line breaks are removed before the text is passed to ChckUpdt.
             SiStrVer_version_infos = Replace(SiStrVer_version_infos, vbNewLine, "", 1, -1, CompareMethod.Text)
@@ -241,13 +240,13 @@ Public Class frmUpdt
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         On Error GoTo Err1
 
-        Hauteur += 1
+        FadeInOpacity += 1
         ' Each 10 ms tick adds 0.01 opacity, so the form is fully opaque after 100 ticks.
-        Me.Opacity = Hauteur / 100
+        Me.Opacity = FadeInOpacity / 100
 
         Application.DoEvents()
 
-        If Hauteur = Eteidr Then
+        If FadeInOpacity = FadeOutOpacity Then
             Timer1.Enabled = False
             CreatingUpdate = False
             ' The animation and the delayed check (Timer4, 2500 ms) start only for a user-started
@@ -263,7 +262,7 @@ Public Class frmUpdt
 Err1:
         Timer1.Enabled = False
 
-        Me.Opacity = Eteidr / 100
+        Me.Opacity = FadeOutOpacity / 100
         CreatingUpdate = False
         If ChkUpdatesByUser Then Timer3.Enabled = True
         If ChkUpdatesByUser Then Timer4.Enabled = True
@@ -284,15 +283,15 @@ Err1:
         On Error GoTo L0
 
         ' Counts down from 100 by 1 per tick, and the form closes once opacity reaches 0.01.
-        Eteidr -= 1
+        FadeOutOpacity -= 1
 
-        Me.Opacity = Eteidr / 100
+        Me.Opacity = FadeOutOpacity / 100
 
 
         Application.DoEvents()
 
 
-        If Eteidr <= 1 Then
+        If FadeOutOpacity <= 1 Then
 
             Timer2.Enabled = False
 

@@ -249,16 +249,14 @@ Module modMain
     ''' failure raised by the call shows a warning and does not reach the caller.
     ''' </summary>
     Public Sub PlayLowSound()
-        Dim DefaultPlayLocation As String
         ' StartupPath is the folder of the running executable and has no trailing separator. That
         ' is why the relative path below begins with a backslash.
-        DefaultPlayLocation = Application.StartupPath
         ' The handler covers only the lines after this one.
         On Error GoTo ErrHandler
         ' The two tests are complementary, so exactly one call runs. Nothing and "" both count as
         ' unset, because Nothing = "" is True for VB strings.
-        If SA_UserSound_Low = "" Then Call Sound.PlaySound(DefaultPlayLocation & "\Resource\Sounds\SignalLow.wav", 1, 1)
-        If SA_UserSound_Low <> "" Then Call Sound.PlaySound(SA_UserSound_Low, 1, 1)
+        If SA_UserSound_Low = "" Then Call Sound.PlaySound(Application.StartupPath & "\Resource\Sounds\SignalLow.wav", 1, Sound.SND_ASYNC)
+        If SA_UserSound_Low <> "" Then Call Sound.PlaySound(SA_UserSound_Low, 1, Sound.SND_ASYNC)
         Exit Sub
 ErrHandler:
         ' ServiceNotification shows the box on the active desktop without an owner window.
@@ -269,11 +267,9 @@ ErrHandler:
     ''' Same rules as PlayLowSound, using SignalUp.wav and SA_UserSound_Up.
     ''' </summary>
     Public Sub PlayUpSound()
-        Dim DefaultPlayLocation As String
-        DefaultPlayLocation = Application.StartupPath
         On Error GoTo ErrHandler
-        If SA_UserSound_Up = "" Then Call Sound.PlaySound(DefaultPlayLocation & "\Resource\Sounds\SignalUp.wav", 1, 1)
-        If SA_UserSound_Up <> "" Then Call Sound.PlaySound(SA_UserSound_Up, 1, 1)
+        If SA_UserSound_Up = "" Then Call Sound.PlaySound(Application.StartupPath & "\Resource\Sounds\SignalUp.wav", 1, Sound.SND_ASYNC)
+        If SA_UserSound_Up <> "" Then Call Sound.PlaySound(SA_UserSound_Up, 1, Sound.SND_ASYNC)
         Exit Sub
 ErrHandler:
         MessageBox.Show("There was an error - Unable to play the sound alert", "WiFi SiStr", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
@@ -423,10 +419,8 @@ ErrHandler:
     ''' below.
     ''' </summary>
     Public Sub StartHelpFile()
-        Dim uri As String
         On Error GoTo ErrHandler
-        uri = Application.StartupPath & "\wifisistr_help.mht"
-        Call Process.Start(uri)
+        Call Process.Start(Application.StartupPath & "\wifisistr_help.mht")
         Exit Sub
 ErrHandler:
         MessageBox.Show("There was an error while loading the Help file." & vbNewLine & vbNewLine & _
@@ -536,7 +530,6 @@ ErrHandler:
 
     'STRINGS
     Public Function SelLanguage()
-        Dim str As Integer = 1
         ' The match is exact and case-sensitive, and there is no Case Else. An unknown DefaultLang
         ' leaves LangStrings as they were, which is Nothing in every slot before the first
         ' successful call. Running IniLanguages first guarantees DefaultLang holds one of the
@@ -2100,12 +2093,10 @@ ErrHandler:
 
     Public Sub ViewHistory()
         'Lance le navigateur a la page VersionHistory
-        Dim uri As String
         ' A failure to open the page is ignored and the sub returns without any message, unlike
         ' StartHelpFile.
         On Error Resume Next
-        uri = "http://www.vendor.example/detailinfo/wifisistr.txt"
-        Call Process.Start(uri)
+        Call Process.Start("http://www.vendor.example/detailinfo/wifisistr.txt")
     End Sub
 
 End Module

@@ -20,19 +20,15 @@ Module modUpdt
         ' runtime error.
         If SourceVal <> "" Then
 
-            Dim LocalVer As String = LocalVersionID
-
-            Dim WebVer As String = SourceVal
-
             ' Comparaison, part by part, so 2.6 is newer than 2.5.3421.19765. A text that is no
             ' version falls into PB.
-            If New Version(LocalVer) < New Version(WebVer) Then
+            If New Version(LocalVersionID) < New Version(SourceVal) Then
 
                 ' UpdateVersionFound is filled only when a newer version is found.
                 UpdateVersionFound = SourceVal
 
                 ChckUpdt = "new"
-            ElseIf New Version(LocalVer) >= New Version(WebVer) Then
+            ElseIf New Version(LocalVersionID) >= New Version(SourceVal) Then
 
                 ChckUpdt = "uptodate"
 
