@@ -56,9 +56,9 @@ Partial Public Class frmSettings
         Dim iTemp As Integer
         ' GetAllSettings returns key and value pairs. Column 0 holds the theme names, and only
         ' those names are listed.
-        Dim GetAllS As String(,) = GetAllSettings("WiFiSiStr_User_Themes", "Names")
-        For iTemp = LBound(GetAllS, 1) To UBound(GetAllS, 1)
-            CheckedListBoxControl1.Items.Add(GetAllS(iTemp, 0), CheckState.Unchecked, True)
+        Dim ThemeNames As String(,) = GetAllSettings("WiFiSiStr_User_Themes", "Names")
+        For iTemp = LBound(ThemeNames, 1) To UBound(ThemeNames, 1)
+            CheckedListBoxControl1.Items.Add(ThemeNames(iTemp, 0), CheckState.Unchecked, True)
 
         Next iTemp
         CheckedListBoxControl1.Items.EndUpdate()
@@ -210,10 +210,10 @@ Partial Public Class frmSettings
         ' TempVal is cleared along with the statistics.
         TempVal = 0
 
-        SaveSetting("WiFiSiStr", "Options", "StatValMinDate", CStr(""))
-        SaveSetting("WiFiSiStr", "Options", "StatValMaxDate", CStr(""))
-        SaveSetting("WiFiSiStr", "Options", "StatAvValMinDate", CStr(""))
-        SaveSetting("WiFiSiStr", "Options", "StatAvValMaxDate", CStr(""))
+        SaveSetting("WiFiSiStr", "Options", "StatValMinDate", "")
+        SaveSetting("WiFiSiStr", "Options", "StatValMaxDate", "")
+        SaveSetting("WiFiSiStr", "Options", "StatAvValMinDate", "")
+        SaveSetting("WiFiSiStr", "Options", "StatAvValMaxDate", "")
         AffStats()
     End Sub
     Public Sub CheckLogPath()
@@ -397,21 +397,15 @@ Partial Public Class frmSettings
     End Sub
 
     Private Sub SimpleButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton16.Click
-        Dim StringDirectory As String
-        Dim filPath
-
         Cursor.Position = New Point(Cursor.Position.X, Cursor.Position.Y + SimpleButton16.Height * 2)
 
         ' The GetSetting default is the in-memory path, so it is used when no folder has been
         ' saved.
-        StringDirectory = GetSetting("WiFiSiStr", "Options", "strSelPathLogs", strSelPathLogs)
-        OpenFileDialog2.InitialDirectory = StringDirectory
+        OpenFileDialog2.InitialDirectory = GetSetting("WiFiSiStr", "Options", "strSelPathLogs", strSelPathLogs)
         OpenFileDialog2.RestoreDirectory = True
         If OpenFileDialog2.ShowDialog() = vbOK Then
-            filPath = OpenFileDialog2.FileName
-
             ' The chosen log file opens in the program associated with its file type.
-            Process.Start(filPath)
+            Process.Start(OpenFileDialog2.FileName)
 
         End If
     End Sub
@@ -455,7 +449,7 @@ Partial Public Class frmSettings
         ' is stored as news, together with the check time.
         If ChckNewsResult <> "" And ChckNewsResult <> "0" Then
             SaveSetting("WiFiSiStr", "Options", "LastOnlineNewsCheck", CStr(Now))
-            SaveSetting("WiFiSiStr", "Options", "LastOnlineNews", CStr(ChckNewsResult))
+            SaveSetting("WiFiSiStr", "Options", "LastOnlineNews", ChckNewsResult)
             ' The newline is added after saving, so the stored news has no leading blank line.
             ChckNewsResult = vbNewLine & ChckNewsResult
         ElseIf ChckNewsResult = "0" Then

@@ -29,14 +29,14 @@ Partial Public Class frmSettings
         ' saves a language nor reloads the texts.
         If AppStarting = True Then Exit Sub
 
-        For xml As Integer = 1 To NbrLangues
+        For a As Integer = 1 To NbrLangues
             ' Items must read as the English name, a space, then the native name in brackets. For
             ' example, if LangListEng(2) is "German" and LangList(2) is "Deutsch", the item is
             ' "German (Deutsch)". The lists are walked from 1 to NbrLangues.
-            If LangListEng(xml) & " (" & LangList(xml) & ")" = ComboBoxEdit1.SelectedItem Then
+            If LangListEng(a) & " (" & LangList(a) & ")" = ComboBoxEdit1.SelectedItem Then
                 ' DefaultLang is set before the reload calls because ThanksTo reads it.
-                DefaultLang = LangListEng(xml)
-                SaveSetting("WiFiSiStr", "Options", "DefaultLang", LangListEng(xml))
+                DefaultLang = LangListEng(a)
+                SaveSetting("WiFiSiStr", "Options", "DefaultLang", LangListEng(a))
                 DefaultLanguage = 1
                 IniLanguages()
                 SelLanguage()

@@ -368,18 +368,18 @@ Partial Public Class frmSettings
 
         ThemeSelectorTip()
 
-        '-- Panel news
+        '-- Panel user themes import and export
         PanelControl11.Left = PanelControl7.Left
         PanelControl11.Top = PanelControl7.Top
-        '-- Panel cnx speed
+        '-- Panel statistics and log files
         PanelControl14.Left = PanelControl7.Left
         PanelControl14.Top = PanelControl7.Top
 
-        '-- Panel sounds
+        '-- Panel news
         PanelControl20.Left = PanelControl7.Left
         PanelControl20.Top = PanelControl7.Top
 
-        '-- Panel Stats
+        '-- Panel sound alerts
         PanelControl22.Left = PanelControl7.Left
         PanelControl22.Top = PanelControl7.Top
 

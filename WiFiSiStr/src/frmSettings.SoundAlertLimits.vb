@@ -17,19 +17,15 @@ Partial Public Class frmSettings
     Private Sub SimpleButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton21.Click
         'Move Mouse Cursor at COS Button position
         Cursor.Position = New Point((Cursor.Position.X - SimpleButton21.Width), Cursor.Position.Y) 'horizontal +
-        Dim WifiSiStrPath As String
-
         On Error Resume Next
 
-        WifiSiStrPath = Application.StartupPath
-
-        OpenFileDialog3.InitialDirectory = WifiSiStrPath & "\Resource\Sounds\"
+        OpenFileDialog3.InitialDirectory = Application.StartupPath & "\Resource\Sounds\"
 
         OpenFileDialog3.FileName = "" 'because propertie kept path after init dir
 
         ' FileName was cleared above, so Cancel leaves it empty. The empty name is saved and
         ' restores the default alert sound.
-        Dim WasSelected = OpenFileDialog3.ShowDialog()
+        OpenFileDialog3.ShowDialog()
 
         'Save user settings
         SaveSetting("WiFiSiStr", "Options", "SA_UserSound_Low", OpenFileDialog3.FileName)
@@ -52,19 +48,15 @@ Partial Public Class frmSettings
     Private Sub SimpleButton22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton22.Click
         'Move Mouse Cursor at COS Button position
         Cursor.Position = New Point((Cursor.Position.X - SimpleButton22.Width), Cursor.Position.Y) 'horizontal +
-        Dim WifiSiStrPath As String
-
         On Error Resume Next
 
-        WifiSiStrPath = Application.StartupPath
-
-        OpenFileDialog3.InitialDirectory = WifiSiStrPath & "\Resource\Sounds\"
+        OpenFileDialog3.InitialDirectory = Application.StartupPath & "\Resource\Sounds\"
 
         OpenFileDialog3.FileName = "" 'because propertie kept path after init dir
 
         ' Cancel leaves FileName empty. The empty name is saved and restores the default
         ' upper-limit sound.
-        Dim WasSelected = OpenFileDialog3.ShowDialog()
+        OpenFileDialog3.ShowDialog()
 
         'Save user settings
         SaveSetting("WiFiSiStr", "Options", "SA_UserSound_Up", OpenFileDialog3.FileName)

@@ -46,23 +46,19 @@ Partial Public Class frmSettings
         If CDbl(SelectedTheme) = 11 And ThemeChanging = False Then
 
             'Check if User Theme is activated
-            Dim R As String = GetSetting("WiFiSiStr_User_Themes", "Options", "UserThemeInUse", False)
             ' A missing key gives the default False, stored as the text "False", which CBool reads
             ' back as False.
-            Dim ActivatedUserTheme As Boolean = CBool(R)
+            Dim ActivatedUserTheme As Boolean = CBool(GetSetting("WiFiSiStr_User_Themes", "Options", "UserThemeInUse", False))
             'Proceed if yes
             If ActivatedUserTheme Then
 
                 'Read the UserThemeInUseName Registry Key
-                Dim L As String = GetSetting("WiFiSiStr_User_Themes", "Options", "UserThemeInUseName", "")
-                If L <> "" Then
-                    Dim UserThemeInUse As String = L
-
-                    Dim InclUserStyle As String = GetSetting("WiFiSiStr_User_Themes", UserThemeInUse, "Include_User_Style", False)
-                    Dim IUS As Boolean = CBool(InclUserStyle)
+                Dim UserThemeInUse As String = GetSetting("WiFiSiStr_User_Themes", "Options", "UserThemeInUseName", "")
+                If UserThemeInUse <> "" Then
+                    Dim IncludeUserStyle As Boolean = CBool(GetSetting("WiFiSiStr_User_Themes", UserThemeInUse, "Include_User_Style", False))
                     ' Both keys are cleared together, so the flag and the theme name never
                     ' disagree.
-                    If IUS Then
+                    If IncludeUserStyle Then
                         SaveSetting("WiFiSiStr_User_Themes", "Options", "UserThemeInUse", False)
                         SaveSetting("WiFiSiStr_User_Themes", "Options", "UserThemeInUseName", "")
                     End If
@@ -106,14 +102,10 @@ Partial Public Class frmSettings
 
         ' Each date defaults to Now when never stored. A record without a saved date therefore
         ' shows the current time in its tooltip.
-        Dim R As String = GetSetting("WiFiSiStr", "Options", "StatValMinDate", Now)
-        Dim St1 As String = R
-        Dim S As String = GetSetting("WiFiSiStr", "Options", "StatValMaxDate", Now)
-        Dim St2 As String = S
-        Dim T As String = GetSetting("WiFiSiStr", "Options", "StatAvValMinDate", Now)
-        Dim St3 As String = T
-        Dim U As String = GetSetting("WiFiSiStr", "Options", "StatAvValMaxDate", Now)
-        Dim St4 As String = U
+        Dim St1 As String = GetSetting("WiFiSiStr", "Options", "StatValMinDate", Now)
+        Dim St2 As String = GetSetting("WiFiSiStr", "Options", "StatValMaxDate", Now)
+        Dim St3 As String = GetSetting("WiFiSiStr", "Options", "StatAvValMinDate", Now)
+        Dim St4 As String = GetSetting("WiFiSiStr", "Options", "StatAvValMaxDate", Now)
 
         Dim ToolTipText1 As String = ""
         Dim ToolTipText2 As String = ""
@@ -387,17 +379,14 @@ Nxt2:
         'Exit if User Themes are displayed
         If UserThemesDisplayed Then Exit Sub
 
-        Dim newpos As Point
-
         ' Moves the pointer down by the button's height before the dialog opens.
-        newpos = New Point(Cursor.Position.X, Cursor.Position.Y + SimpleButton4.Height)
-        Cursor.Position = newpos
+        Cursor.Position = New Point(Cursor.Position.X, Cursor.Position.Y + SimpleButton4.Height)
 
-        Dim Settings As New Form3
+        Dim ThemeScreenForm As New Form3
         ' UserThemesDisplayed stays True for as long as the modal dialog is open. Style changes
         ' made meanwhile leave the user theme alone.
         UserThemesDisplayed = True
-        Settings.ShowDialog()
+        ThemeScreenForm.ShowDialog()
         UserThemesDisplayed = False
 
         'Update the balloon tip
@@ -451,10 +440,7 @@ a:
 
         On Error Resume Next
         'Display help icon as if alt F1
-        Dim newpos As Point
-
-        newpos = New Point(Cursor.Position.X, Cursor.Position.Y + SimpleButton5.Height)
-        Cursor.Position = newpos
+        Cursor.Position = New Point(Cursor.Position.X, Cursor.Position.Y + SimpleButton5.Height)
 
         StartHelpFile()
     End Sub
@@ -520,9 +506,9 @@ a:
         On Error Resume Next
 
         If Not PanelControl11.Visible And Not PanelControl14.Visible And Not PanelControl20.Visible And Not PanelControl22.Visible Then
-            PanelControl14.Visible = True 'Transparency Spin Edit Settings (Retractable)
+            PanelControl14.Visible = True 'Statistics and log files (Retractable)
             PanelControl11.Visible = False 'User Theme Settings
-            PanelControl20.Visible = False  'Main menu & Secondary Settings
+            PanelControl20.Visible = False  'News
             PanelControl22.Visible = False
             SimpleButton11.Text = "Advanced #2"
             SimpleButton11.ToolTip = "Launch the Advanced Settings #2 (in English only)"
@@ -531,7 +517,7 @@ a:
             Application.DoEvents()
         Else
             If Not PanelControl11.Visible And PanelControl14.Visible And Not PanelControl20.Visible And Not PanelControl22.Visible Then
-                PanelControl22.Visible = True 'Resolve-fix False Signal Strength Values for WEP WIFI (Retractable)
+                PanelControl22.Visible = True 'Sound alerts (Retractable)
                 PanelControl11.Visible = False
                 PanelControl14.Visible = False
                 PanelControl20.Visible = False
@@ -551,7 +537,7 @@ a:
                     Application.DoEvents()
                 Else
                     If PanelControl11.Visible And Not PanelControl14.Visible And Not PanelControl20.Visible And Not PanelControl22.Visible Then
-                        PanelControl20.Visible = True 'Back to the standard settings (Retractable)
+                        PanelControl20.Visible = True 'News (Retractable)
                         PanelControl14.Visible = False
                         PanelControl11.Visible = False
                         PanelControl22.Visible = False

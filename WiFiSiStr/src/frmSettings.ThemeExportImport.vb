@@ -28,11 +28,11 @@ Partial Public Class frmSettings
         ' case shows a message.
         If TextEdit2.Text = "" Or CheckedListBoxControl1.CheckedItems.Count = 0 Or CheckedListBoxControl1.ItemCount = 0 Then
             If TextEdit2.Text = "" Then
-                MessageBox.Show("You must define the path first in order to use this option.", "WiFi SiStr - Export User Themes", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, CType(MessageBoxOptions.DefaultDesktopOnly, MessageBoxOptions))
+                MessageBox.Show("You must define the path first in order to use this option.", "WiFi SiStr - Export User Themes", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
             ElseIf CheckedListBoxControl1.CheckedItems.Count = 0 Then
-                MessageBox.Show("You must select one or more themes in the list in order to use this option.", "WiFi SiStr - Export User Themes", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, CType(MessageBoxOptions.DefaultDesktopOnly, MessageBoxOptions))
+                MessageBox.Show("You must select one or more themes in the list in order to use this option.", "WiFi SiStr - Export User Themes", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
             ElseIf CheckedListBoxControl1.ItemCount = 0 Then
-                MessageBox.Show("There are no user themes available.", "WiFi SiStr - Export User Themes", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, CType(MessageBoxOptions.DefaultDesktopOnly, MessageBoxOptions))
+                MessageBox.Show("There are no user themes available.", "WiFi SiStr - Export User Themes", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
             End If
         Else
             Label21.Text = "Please wait..."
@@ -55,13 +55,13 @@ Partial Public Class frmSettings
 
                     ' Main FiLe
                     ' Create/Open the Text that we are creating.
-                    Dim THW As String
+                    Dim ThemeFilePath As String
 
                     ' One file per checked theme, named after the theme with ".oblelin", in the chosen
                     ' folder. A file with that name is overwritten.
-                    THW = strSelPath & "\" & CheckedListBoxControl1.Items.Item(j).Value & ".oblelin"
+                    ThemeFilePath = strSelPath & "\" & CheckedListBoxControl1.Items.Item(j).Value & ".oblelin"
 
-                    m_W = New StreamWriter(THW)
+                    m_W = New StreamWriter(ThemeFilePath)
 
                     ' The author comes from the global options, not from the theme, so every
                     ' exported theme gets the current author.
@@ -127,15 +127,12 @@ Err_Appl:
         ' A file that cannot be read, or that holds no name, stores nothing and the label says the
         ' import failed.
         On Error GoTo Err_Import
-        Dim stra As String
 
         ' Slots 1 to 26 are used, one per key; slots 0 and 27 stay empty. Keys missing from the
         ' file leave their slot Nothing, which SaveSetting refuses, so they are not stored.
         Dim Data(27) As String
         ' The dialog opens in the last saved export folder, or in strSelPath if none is saved.
-        stra = GetSetting("WiFiSiStr", "Options", "strSelPath", strSelPath)
-
-        OpenFileDialog1.InitialDirectory = stra
+        OpenFileDialog1.InitialDirectory = GetSetting("WiFiSiStr", "Options", "strSelPath", strSelPath)
         ' Puts the process working directory back after the dialog closes.
         OpenFileDialog1.RestoreDirectory = True
         Dim N As Integer
@@ -285,12 +282,9 @@ Err_Import:
         ' Clicks that arrive while the form is still loading are ignored.
         If AppStarting = True Then Exit Sub
         On Error Resume Next
-        Dim P As Point
-        P = Cursor.Position
         ' The cursor is moved up by one button height before the dialog opens; the import button
         ' moves it down by the same amount.
-        Dim myPoint As New Point(P.X, Cursor.Position.Y - SimpleButton9.Height)
-        Cursor.Position = myPoint
+        Cursor.Position = New Point(Cursor.Position.X, Cursor.Position.Y - SimpleButton9.Height)
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK And FolderBrowserDialog1.SelectedPath <> "" Then
             strSelPath = FolderBrowserDialog1.SelectedPath
             TextEdit2.Text = strSelPath
@@ -300,10 +294,7 @@ Err_Import:
     End Sub
 
     Private Sub SimpleButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton7.Click
-        Dim P As Point
-        P = Cursor.Position
-        Dim myPoint As New Point(P.X, Cursor.Position.Y + SimpleButton9.Height)
-        Cursor.Position = myPoint
+        Cursor.Position = New Point(Cursor.Position.X, Cursor.Position.Y + SimpleButton9.Height)
         Label21.Text = "Please wait..."
         ImportThemesNow()
     End Sub
