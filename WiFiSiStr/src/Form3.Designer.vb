@@ -5,7 +5,7 @@ Imports Microsoft.Win32
 Partial Public Class Form3
     Inherits System.Windows.Forms.Form
 
-#Region "Long Windows Form Designer generated code"
+#Region " Windows Form Designer generated code "
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form3))

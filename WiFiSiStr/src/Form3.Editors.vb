@@ -342,17 +342,17 @@ Partial Public Class Form3
         ' Any error in applying the theme is skipped. The remaining lines still run and record the
         ' theme as in use.
         On Error Resume Next
-        Dim ThemeColor As Object
+        Dim SelectedThemeName As Object
         '\\\
-        ThemeColor = ComboBoxEdit9.SelectedItem
+        SelectedThemeName = ComboBoxEdit9.SelectedItem
         ApplyUserThemes(ComboBoxEdit9.SelectedItem)
         UserColorsIni()
         '\\\
-        ComboBoxEdit9.SelectedItem = ThemeColor
+        ComboBoxEdit9.SelectedItem = SelectedThemeName
         ' Theme data lives under a separate application name, "WiFiSiStr_User_Themes", apart from
         ' the "WiFiSiStr" window settings. The MouseMove tooltip reads these two values.
         SaveSetting("WiFiSiStr_User_Themes", "Options", "UserThemeInUse", CStr(True))
-        SaveSetting("WiFiSiStr_User_Themes", "Options", "UserThemeInUseName", CStr(ThemeColor))
+        SaveSetting("WiFiSiStr_User_Themes", "Options", "UserThemeInUseName", CStr(SelectedThemeName))
         ' Deleting needs a selected theme, so the button is enabled only once a theme has been
         ' chosen.
         SimpleButton5.Enabled = True

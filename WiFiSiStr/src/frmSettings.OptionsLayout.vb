@@ -1,7 +1,7 @@
 Partial Public Class frmSettings
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designor Manual Added Code"
+#Region " Windows Form Designer generated code "
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()

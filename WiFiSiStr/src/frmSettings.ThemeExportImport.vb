@@ -322,7 +322,7 @@ Err_Import:
     ''' says none are available.
     ''' </summary>
     Public Sub ThemesTotal()
-        Dim ES As Integer = 0
+        Dim CheckedCount As Integer = 0
         On Error Resume Next
 
         If CheckedListBoxControl1.ItemCount <> 0 Then
@@ -330,18 +330,18 @@ Err_Import:
 
             For j = 0 To CheckedListBoxControl1.ItemCount - 1
                 If CheckedListBoxControl1.Items.Item(j).CheckState = CheckState.Checked Then
-                    ES += 1
+                    CheckedCount += 1
                 End If
             Next j
-            If ES = 1 Then
-                Label47.Text = CStr(ES) & " theme on " & CStr(CheckedListBoxControl1.ItemCount) & " selected"
+            If CheckedCount = 1 Then
+                Label47.Text = CStr(CheckedCount) & " theme on " & CStr(CheckedListBoxControl1.ItemCount) & " selected"
             End If
 
-            If ES > 1 Then
-                Label47.Text = CStr(ES) & " themes on " & CStr(CheckedListBoxControl1.ItemCount) & " selected"
+            If CheckedCount > 1 Then
+                Label47.Text = CStr(CheckedCount) & " themes on " & CStr(CheckedListBoxControl1.ItemCount) & " selected"
             End If
 
-            If ES = 0 Then
+            If CheckedCount = 0 Then
                 If CheckedListBoxControl1.ItemCount = 1 Then
                     Label47.Text = CStr(CheckedListBoxControl1.ItemCount) & " user theme available"
                 End If

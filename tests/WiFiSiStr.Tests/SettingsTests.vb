@@ -1,4 +1,4 @@
-''' <summary>Job 10 (settings window), with the statistics and log options it shows (jobs 5 and 6).</summary>
+''' <summary>The settings window, with the statistics and log options it shows.</summary>
 Public Class SettingsTests
     Implements IDisposable
 

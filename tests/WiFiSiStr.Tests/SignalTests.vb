@@ -1,4 +1,4 @@
-''' <summary>Job 3 (the gauge), job 5 (statistics) and job 6 (log export).</summary>
+''' <summary>The gauge, the statistics and the log export.</summary>
 Public Class SignalTests
     Implements IDisposable
 

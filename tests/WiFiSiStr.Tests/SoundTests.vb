@@ -1,4 +1,4 @@
-''' <summary>Job 7, sound alerts, heard through the PlaySound stand-in's report on standard error.</summary>
+''' <summary>Sound alerts, heard through the PlaySound stand-in's report on standard error.</summary>
 Public Class SoundTests
     Implements IDisposable
 

@@ -1,4 +1,4 @@
-''' <summary>Job 1 (EULA), job 2 (single instance) and job 4 (dragging with magnets).</summary>
+''' <summary>The EULA, the single instance and dragging with magnets.</summary>
 Public Class StartTests
 
     Public Sub New()

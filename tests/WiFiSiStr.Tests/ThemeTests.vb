@@ -1,4 +1,4 @@
-''' <summary>Job 11 (the themes editor, Form3) and job 12 (export and import in the settings window).</summary>
+''' <summary>The themes editor (Form3) and the export and import in the settings window.</summary>
 Public Class ThemeTests
 
     Public Sub New()
@@ -125,7 +125,7 @@ Public Class ThemeTests
 
 End Class
 
-''' <summary>Job 12 (export and import in the settings window) and job 16 (the OBLELIN program).</summary>
+''' <summary>The export and import in the settings window, and the OBLELIN program.</summary>
 Public Class ThemeFileTests
     Private ReadOnly _dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
 

@@ -1,4 +1,4 @@
-''' <summary>Job 8 (tray and balloon) and job 15 (About).</summary>
+''' <summary>The tray, the balloon and About.</summary>
 Public Class TrayTests
 
     Public Sub New()

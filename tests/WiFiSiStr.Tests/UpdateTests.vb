@@ -1,4 +1,4 @@
-''' <summary>Job 13 (update checks) and job 14 (news), through the update-server stand-in.</summary>
+''' <summary>The update checks and the news, through the update-server stand-in.</summary>
 Public Class UpdateTests
     Implements IDisposable
 
